@@ -1,0 +1,4 @@
+Partial Class 设置页
+    Inherits System.Windows.Forms.Form
+
+End Class
