@@ -9,7 +9,7 @@ Partial Public Class 主页
     Friend WithEvents 自动跟踪 As System.Windows.Forms.Timer
     Friend WithEvents 首次运行 As System.Windows.Forms.CheckBox
 
-    Dim VIP() As String
+    Dim VIP(0) As String
 
     Private Sub 加载配置_Click(sender As Object, e As EventArgs) Handles 加载配置.Click
         If IO.Directory.Exists(INI文件夹路径) = False Then

@@ -69,6 +69,7 @@ Partial Public Class 主页
         Public Right As Integer
         Public Bottom As Integer
     End Structure
+    Private Declare Function GetWindowRect Lib "user32" (ByVal hwnd As Integer, ByRef lpRect As RECT) As Integer
     ''' <summary>
     ''' A WM_HOTKEY message carries the registered hotkey id in WParam, and the matching button or
     ''' menu item is clicked in code. Every message, hotkey or not, still goes on to the base
@@ -475,7 +476,7 @@ Partial Public Class 主页
                     配置文件 = 配置文件.Substring(0, 配置文件.Length - 2)
                     Dim ParentFolder As String = Directory.GetParent(配置文件).ToString
                     ParentFolder += "\QQGAME\junqiRPG\Info.ini"
-                    WriteINI("QQ游戏", "安装目录", 设置页.QQ游戏目录.Text, 信息文件)
+                    WriteINI("QQ游戏", "安装目录", 设置页.QQ游戏目录.Text, INI文件路径)
                     WriteINI("QQ游戏", "游戏配置文件", ParentFolder, 信息文件)
                     游戏INI文件路径 = ParentFolder
                 End If

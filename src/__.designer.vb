@@ -322,8 +322,8 @@ Partial Public Class 设置页
     Friend WithEvents 记录对战QQ As System.Windows.Forms.CheckBox
 
     Dim AC, VC, VC2, WC, DC As String
-    Dim YM() As String
-    Dim JM() As String
+    Dim YM(7) As String
+    Dim JM(10) As String
     Dim DJS As Integer
     Dim RNDC As String
     Dim 前者 As Button

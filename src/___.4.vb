@@ -297,7 +297,7 @@ Partial Public Class 设置页
 
     Private Sub Custom恢复默认_Click(sender As Object, e As EventArgs) Handles Custom恢复默认.Click
         ' Custom marks live in their own file under an empty section name, keyed by cell number.
-        Dim INI存放位置 As String = "C:\Users\Administrator\Documents\四国军棋记棋器\CustomBJ.ini"
+        Dim INI存放位置 As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\四国军棋记棋器\CustomBJ.ini"
         ' The order matters. Cells 7 to 30 are cleared first, then cells 1 to 5 get mark 1, and
         ' then cells 6, 8 and 10 get mark 6, overwriting the clears of 8 and 10. Result: 1–5 → 1;
         ' 6, 8, 10 → 6; 7, 9 and 11–30 → 0.

@@ -1,0 +1,22 @@
+''' <summary>
+''' 玩家信息：列出其他三家的帐号（未知的为“未知”），游戏窗口在前台时显示在其旁边。
+''' </summary>
+Public Class 游戏信息页
+    Private Declare Function GetWindowRect Lib "user32" (ByVal hwnd As Integer, ByRef lpRect As RECT) As Integer
+    Private Structure RECT
+        Dim Left, Top, Right, Bottom As Integer
+    End Structure
+
+    Private Sub 查找窗口_Tick(sender As Object, e As EventArgs) Handles 查找窗口.Tick
+        Dim sRect As RECT
+        Dim aa As Integer = ModMem.FindWindow(Nothing, "四国军棋角色版")
+        If aa <> 0 AndAlso aa = GetForegroundWindow() Then
+            GetWindowRect(aa, sRect)
+            Me.Visible = True
+            Me.Top = sRect.Top
+            Me.Left = sRect.Right
+        Else
+            Me.Visible = False
+        End If
+    End Sub
+End Class
