@@ -64,7 +64,7 @@ Module API常规模块
             ElseIf 节末 >= 0 Then
                 行列表.Insert(节末, AppName & "=" & lpDefault)
             End If
-            IO.File.WriteAllLines(FileName, 行列表, Text.Encoding.Default)
+            IO.File.WriteAllLines(FileName, 行列表, If(Text.Encoding.Default.CodePage = 65001, New Text.UTF8Encoding(False), Text.Encoding.Default))
         Catch
         End Try
     End Sub

@@ -2191,8 +2191,8 @@ Partial Class 主页
         '
         '释放内存
         '
-        Me.释放内存.Enabled = True
         Me.释放内存.Interval = 60000
+        Me.释放内存.Enabled = True
         '
         '主页
         '

@@ -1,0 +1,118 @@
+Imports System.Collections.Concurrent
+Imports System.Linq
+Imports System.Threading
+Imports 四国军棋记棋器_2018_.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test on one thread, as the program runs on its own: the program's default form
+''' instances belong to the thread that made them. The program starts once, as 主页 shows.
+''' </summary>
+Module 界面
+    Private ReadOnly 队列 As New BlockingCollection(Of Action)
+    Private ReadOnly 线程 As Thread = 开线程()
+
+    Private Function 开线程() As Thread
+        Dim t As New Thread(Sub()
+                                For Each 动作 In 队列.GetConsumingEnumerable()
+                                    动作()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs the action on the program's thread, with the program started, and waits for it.</summary>
+    Public Sub 运行(ByVal 动作 As Action)
+        Dim 错误 As Exception = Nothing
+        Using 完成 As New ManualResetEventSlim()
+            队列.Add(Sub()
+                       Try
+                           启动()
+                           动作()
+                       Catch ex As Exception
+                           错误 = ex
+                       Finally
+                           完成.Set()
+                       End Try
+                   End Sub)
+            完成.Wait()
+        End Using
+        If 错误 IsNot Nothing Then Throw New Exception(错误.Message, 错误)
+    End Sub
+
+    Private 已启动 As Boolean
+
+    Private Sub 启动()
+        If 已启动 Then Return
+        已启动 = True
+        Dim 桌面 = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        IO.Directory.CreateDirectory(桌面)
+        MyProject.Forms.主页.Show()
+        ' Mono cannot limit a process's working set, so the panel's 释放内存 timer is stopped here.
+        MyProject.Forms.主页.释放内存.Enabled = False
+        处理消息()
+    End Sub
+
+    Public ReadOnly Property 配置文件 As String
+        Get
+            Return INI文件路径
+        End Get
+    End Property
+
+    Public Sub 处理消息(Optional ByVal 毫秒 As Integer = 50)
+        Dim 到时 = Date.Now.AddMilliseconds(毫秒)
+        Do
+            System.Windows.Forms.Application.DoEvents()
+            Thread.Sleep(5)
+        Loop While Date.Now < 到时
+    End Sub
+
+    ''' <summary>Closes the message boxes that the action opens, as a user answering them would.</summary>
+    Public Function 关闭对话框(ByVal 动作 As Action) As List(Of String)
+        Dim 文字 As New List(Of String)
+        Dim 计时 As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler 计时.Tick, Sub()
+                                For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+                                    If f.GetType().Name.Contains("MessageBox") Then
+                                        文字.Add(f.Text & "|" & String.Join("|", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                        f.Close()
+                                    End If
+                                Next
+                            End Sub
+        计时.Start()
+        Try
+            动作()
+        Finally
+            计时.Stop()
+        End Try
+        Return 文字
+    End Function
+
+    ''' <summary>Opens the game client's stand-in window at (x, y) and waits until it can be found.</summary>
+    Public Function 开游戏窗口(ByVal x As Integer, ByVal y As Integer) As Process
+        Dim p = Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "game-standin"), x & " " & y)
+        For i = 1 To 100
+            If ModMem.FindWindow(Nothing, "四国军棋角色版") <> 0 Then Exit For
+            处理消息(50)
+        Next
+        Return p
+    End Function
+
+    Public Sub 关游戏窗口(ByVal p As Process)
+        p.Kill()
+        p.WaitForExit()
+        For i = 1 To 100
+            If ModMem.FindWindow(Nothing, "四国军棋角色版") = 0 Then Exit For
+            处理消息(50)
+        Next
+    End Sub
+
+    ''' <summary>Calls a private handler of a form, as its event would.</summary>
+    Public Sub 调用(ByVal 对象 As Object, ByVal 名称 As String, ParamArray 参数 As Object())
+        对象.GetType().GetMethod(名称, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(对象, 参数)
+    End Sub
+End Module
