@@ -65,7 +65,7 @@ Partial Public Class 复盘管理页
     ''' <summary>
     ''' Moves focus onto the hidden 焦点 button.
     ''' </summary>
-    Private Sub 复盘管理页_Deactivate(sender As Object, e As EventArgs)
+    Private Sub 复盘管理页_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
         焦点.Focus()
     End Sub
 

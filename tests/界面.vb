@@ -27,31 +27,36 @@ Module 界面
 
     ''' <summary>Runs the action on the program's thread, with the program started, and waits for it.</summary>
     Public Sub 运行(ByVal 动作 As Action)
-        Dim 错误 As Exception = Nothing
+        Dim 失败 As Exception = Nothing
         Using 完成 As New ManualResetEventSlim()
             队列.Add(Sub()
                        Try
                            启动()
                            动作()
+                           If 错误.Count > 0 Then Throw New AggregateException(错误.ToArray())
                        Catch ex As Exception
-                           错误 = ex
+                           失败 = ex
                        Finally
+                           错误.Clear()
                            完成.Set()
                        End Try
                    End Sub)
             完成.Wait()
         End Using
-        If 错误 IsNot Nothing Then Throw New Exception(错误.Message, 错误)
+        If 失败 IsNot Nothing Then Throw New Exception(失败.ToString(), 失败)
     End Sub
 
     Private 已启动 As Boolean
+    ''' <summary>What the program's own event handlers threw while messages were handled.</summary>
+    Private ReadOnly 错误 As New List(Of Exception)
 
     Private Sub 启动()
         If 已启动 Then Return
         已启动 = True
         Dim 桌面 = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
         IO.Directory.CreateDirectory(桌面)
-        MyProject.Forms.主页.Show()
+        AddHandler System.Windows.Forms.Application.ThreadException, Sub(o, e) 错误.Add(e.Exception)
+        关闭对话框(Sub() MyProject.Forms.主页.Show())
         ' Mono cannot limit a process's working set, so the panel's 释放内存 timer is stopped here.
         MyProject.Forms.主页.释放内存.Enabled = False
         处理消息()
@@ -79,7 +84,8 @@ Module 界面
                                 For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
                                     If f.GetType().Name.Contains("MessageBox") Then
                                         文字.Add(f.Text & "|" & String.Join("|", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                                        f.Close()
+                                        Dim 按钮 = f.Controls.OfType(Of Button)().FirstOrDefault()
+                                        If 按钮 IsNot Nothing Then 按钮.PerformClick() Else f.Close()
                                     End If
                                 Next
                             End Sub
