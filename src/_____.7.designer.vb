@@ -93,6 +93,7 @@ Partial Class 进程监控页
         Me.Controls.Add(Me.HwndList)
         Me.Controls.Add(Me.测试)
         Me.Name = "进程监控页"
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.Text = "四国军棋记棋器服务组件"

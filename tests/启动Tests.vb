@@ -1,7 +1,7 @@
 Imports 四国军棋记棋器_2018_.My
 
 Public Class 启动Tests
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 第一次启动建立配置并显示面板()
         运行(Sub()
                Assert.True(MyProject.Forms.主页.Visible)

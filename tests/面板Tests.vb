@@ -8,7 +8,7 @@ Public Class 面板Tests
         End Get
     End Property
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 标记面板选中的图标进入暗记棋子()
         运行(Sub()
                Dim 棋子 = 主.PictureBox1
@@ -20,7 +20,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 消耗面板左键显示清除右键换第二图()
         运行(Sub()
                MyProject.Forms.设置页.双明.Checked = False
@@ -38,7 +38,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 重记清空暗记并按双明恢复明记图标()
         运行(Sub()
                暗记棋子(3).Image = 标记页图标(1).Image
@@ -55,7 +55,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 换色按方位和四暗给棋子背景()
         运行(Sub()
                Dim 图 = MyProject.Forms.图片资源页
@@ -73,7 +73,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 开关收起展开与提示不越过面板尺寸()
         运行(Sub()
                主.面板形状调整BUTUON.PerformClick()
@@ -96,7 +96,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 更多和托盘菜单()
         运行(Sub()
                主.更多.PerformClick()
@@ -113,7 +113,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 工具栏模式转交按钮并分开显示()
         运行(Sub()
                Dim 设 = MyProject.Forms.设置页
@@ -122,7 +122,7 @@ Public Class 面板Tests
                Assert.Equal("1", GetINI("常规", "工具栏模式", "", 配置文件))
                Assert.True(MyProject.Forms.工具栏页.Visible)
                暗记棋子(5).Image = 标记页图标(2).Image
-               MyProject.Forms.工具栏页.G重记.PerformClick()
+               调用(MyProject.Forms.工具栏页.G重记, "OnClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                Assert.Null(暗记棋子(5).Image)
                设.工具栏模式.Checked = False
                调用(设, "工具栏模式_Click", 设.工具栏模式, EventArgs.Empty)
@@ -131,7 +131,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 热键消息转到重记和换色()
         运行(Sub()
                Dim 设 = MyProject.Forms.设置页
@@ -148,7 +148,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 跟踪游戏窗口并在游戏关闭后隐藏()
         运行(Sub()
                Dim 设 = MyProject.Forms.设置页
@@ -173,7 +173,7 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 桌面快捷方式经WScriptShell写出()
         运行(Sub()
                Dim 桌面 = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
@@ -184,12 +184,12 @@ Public Class 面板Tests
            End Sub)
     End Sub
 
-    <Fact(Skip:="starting 主页 inside the test host hangs after 注册热键; see the closing note")>
+    <Fact>
     Public Sub 会员功能未激活时拒绝()
         运行(Sub()
                Dim 会 = MyProject.Forms.会员购买激活页
                会.激活码.Text = "1234567"
-               会.激活.PerformClick()
+               调用(会, "激活_Click", 会.激活, EventArgs.Empty)
                Assert.Contains("激活码错误", 会.激活.Text)
                会.激活码.Text = "12345678"
                MyProject.Forms.设置页.Hide()
