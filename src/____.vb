@@ -30,7 +30,7 @@ Public Class 小贴士页
         Dim aa As Integer, bb As String = Nothing, cc As String = Nothing
         bb = "四国军棋角色版"
         ' A null class name makes FindWindow match on the window title alone.
-        aa = FindWindow(cc, bb)
+        aa = ModMem.FindWindow(cc, bb)
         If aa <> 0 Then
             ' The bar is shown only while the game window is in front. Its top edge is placed at
             ' the game window's bottom, aligned with its left edge.

@@ -11,7 +11,7 @@ Partial Public Class 复盘管理页
             If InStr(保存对话框.FileName, ".jql") = 0 Then 保存对话框.FileName &= ".jql"
             ' The menu item's Tag picks the side whose layout array is written: 0 red, 1 blue, 2
             ' green, 3 purple. Any other tag writes nothing.
-            Select Case sender.tag
+            Select Case Array.IndexOf({保存红方ToolStripMenuItem, 保存蓝方ToolStripMenuItem, 保存绿方ToolStripMenuItem, 保存紫方ToolStripMenuItem}, sender)
                 Case 0
                     File.WriteAllBytes(保存对话框.FileName, 复盘红棋子布局数组)
                 Case 1

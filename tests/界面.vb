@@ -83,7 +83,7 @@ Module 界面
         AddHandler 计时.Tick, Sub()
                                 For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
                                     If f.GetType().Name.Contains("MessageBox") Then
-                                        文字.Add(f.Text & "|" & String.Join("|", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                        文字.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
                                         Dim 按钮 = f.Controls.OfType(Of Button)().FirstOrDefault()
                                         If 按钮 IsNot Nothing Then 按钮.PerformClick() Else f.Close()
                                     End If
@@ -96,6 +96,48 @@ Module 界面
             计时.Stop()
         End Try
         Return 文字
+    End Function
+
+    ''' <summary>
+    ''' Answers the file or folder dialog that the action opens, as a user choosing 路径 would: the
+    ''' file name box gets the path (a folder dialog keeps the SelectedPath the test gave it).
+    ''' </summary>
+    Public Sub 选择路径(ByVal 路径 As String, ByVal 动作 As Action)
+        Dim 计时 As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler 计时.Tick, Sub()
+                                For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
+                                    If f.GetType().Name <> "DialogForm" Then Continue For
+                                    Dim 文件名 = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                                    If 文件名 IsNot Nothing Then 文件名.Text = 路径
+                                    f.Controls.OfType(Of Button)().First(Function(b) {"Save", "Open", "OK"}.Contains(b.Text)).PerformClick()
+                                Next
+                            End Sub
+        计时.Start()
+        Try
+            动作()
+        Finally
+            计时.Stop()
+        End Try
+    End Sub
+
+    Public Function 新文件夹() As String
+        Dim 路径 = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(路径)
+        Return 路径
+    End Function
+
+    ''' <summary>
+    ''' Installs the game as its client leaves it: the registry value names 根/QQGame/, and the game's
+    ''' Info.ini beside it names the replay folder 根/复盘. Returns the install folder.
+    ''' </summary>
+    Public Function 游戏已安装(ByVal 根 As String) As String
+        IO.Directory.CreateDirectory(根 & "/QQGAME/junqiRPG")
+        IO.Directory.CreateDirectory(根 & "/复盘")
+        WriteINI("public", "SavePath", 根 & "/复盘", 根 & "/QQGAME/junqiRPG/Info.ini")
+        Using 键 = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("software\tencent\qqgame\sys")
+            键.SetValue("tempestrootdirectory", 根 & "/QQGame/")
+        End Using
+        Return 根 & "/QQGame/"
     End Function
 
     ''' <summary>Opens the game client's stand-in window at (x, y) and waits until it can be found.</summary>

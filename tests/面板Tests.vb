@@ -206,4 +206,18 @@ Public Class 面板Tests
                会.激活码.Text = ""
            End Sub)
     End Sub
+
+    <Fact>
+    Public Sub 找到游戏目录并把复盘目录交给设置复盘管理与监控()
+        运行(Sub()
+               Dim 根 = 新文件夹()
+               Dim 安装 = 游戏已安装(根)
+               主.获取QQ游戏目录.PerformClick()
+               Assert.Equal(安装, GetINI("QQ游戏", "安装目录", "", 配置文件))
+               Assert.Equal(根 & "/复盘", GetINI("QQ游戏", "复盘目录", "", INI文件夹路径 & "Info.ini"))
+               Assert.Equal(根 & "/复盘\", MyProject.Forms.设置页.复盘路径TextBox.Text)
+               Assert.Equal(根 & "/复盘\", MyProject.Forms.复盘管理页.TextBox快速浏览目录.Text)
+               Assert.Equal(根 & "/复盘\", MyProject.Forms.进程监控页.复盘监控.Path)
+           End Sub)
+    End Sub
 End Class
