@@ -2192,7 +2192,8 @@ Partial Class 主页
         '释放内存
         '
         Me.释放内存.Interval = 60000
-        Me.释放内存.Enabled = True
+        ' Only Windows can limit a working set; under Mono the setter throws and would end the program.
+        Me.释放内存.Enabled = Environment.OSVersion.Platform = PlatformID.Win32NT
         '
         '主页
         '

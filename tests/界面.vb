@@ -57,8 +57,6 @@ Module 界面
         IO.Directory.CreateDirectory(桌面)
         AddHandler System.Windows.Forms.Application.ThreadException, Sub(o, e) 错误.Add(e.Exception)
         关闭对话框(Sub() MyProject.Forms.主页.Show())
-        ' Mono cannot limit a process's working set, so the panel's 释放内存 timer is stopped here.
-        MyProject.Forms.主页.释放内存.Enabled = False
         处理消息()
     End Sub
 
