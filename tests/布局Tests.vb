@@ -29,10 +29,17 @@ Public Class 布局Tests
         Return 路径
     End Function
 
+    ''' <summary>Shows the editor with the red piece set, as it starts.</summary>
+    Private Shared Sub 红色打开()
+        编.Show()
+        编.加载布局数组.Tag = 0
+        编.加载布局数组.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub 打开布局文件而拒绝错误文件()
         运行(Sub()
-               编.Show()
+               红色打开()
                Dim 文件夹 = 新文件夹()
                选择路径(布局文件(文件夹, "甲.jql"), Sub() 调用(编, "打开_Click", 编.调入布局, EventArgs.Empty))
                Assert.Equal(2, 棋子布局数组(46))
@@ -50,7 +57,7 @@ Public Class 布局Tests
     <Fact>
     Public Sub 点两子交换并守军旗地雷炸弹的位置()
         运行(Sub()
-               编.Show()
+               红色打开()
                编.加载布局文件.Tag = 布局文件(新文件夹(), "乙.jql")
                编.加载布局文件.PerformClick()
                Dim 点 = Sub(格 As Integer) 调用(编, "棋20_Click", 布局棋子(格), EventArgs.Empty)
