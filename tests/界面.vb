@@ -77,22 +77,12 @@ Module 界面
     ''' <summary>Closes the message boxes that the action opens, as a user answering them would.</summary>
     Public Function 关闭对话框(ByVal 动作 As Action) As List(Of String)
         Dim 文字 As New List(Of String)
-        Dim 计时 As New System.Windows.Forms.Timer With {.Interval = 200}
-        AddHandler 计时.Tick, Sub()
-                                For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-                                    If f.GetType().Name.Contains("MessageBox") Then
-                                        文字.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
-                                        Dim 按钮 = f.Controls.OfType(Of Button)().FirstOrDefault()
-                                        If 按钮 IsNot Nothing Then 按钮.PerformClick() Else f.Close()
-                                    End If
-                                Next
-                            End Sub
-        计时.Start()
-        Try
-            动作()
-        Finally
-            计时.Stop()
-        End Try
+        应答(Sub(f)
+               If Not f.GetType().Name.Contains("MessageBox") Then Return
+               文字.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(f)))
+               Dim 按钮 = f.Controls.OfType(Of Button)().FirstOrDefault()
+               If 按钮 IsNot Nothing Then 按钮.PerformClick() Else f.Close()
+           End Sub, 动作)
         Return 文字
     End Function
 
@@ -101,13 +91,20 @@ Module 界面
     ''' file name box gets the path (a folder dialog keeps the SelectedPath the test gave it).
     ''' </summary>
     Public Sub 选择路径(ByVal 路径 As String, ByVal 动作 As Action)
+        应答(Sub(f)
+               If f.GetType().Name <> "DialogForm" Then Return
+               Dim 文件名 = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+               If 文件名 IsNot Nothing Then 文件名.Text = 路径
+               f.Controls.OfType(Of Button)().First(Function(b) {"Save", "Open", "OK"}.Contains(b.Text)).PerformClick()
+           End Sub, 动作)
+    End Sub
+
+    ''' <summary>Runs the action while every open window is handed to 处理 five times a second.</summary>
+    Private Sub 应答(ByVal 处理 As Action(Of Form), ByVal 动作 As Action)
         Dim 计时 As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler 计时.Tick, Sub()
                                 For Each f As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form).ToList()
-                                    If f.GetType().Name <> "DialogForm" Then Continue For
-                                    Dim 文件名 = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                    If 文件名 IsNot Nothing Then 文件名.Text = 路径
-                                    f.Controls.OfType(Of Button)().First(Function(b) {"Save", "Open", "OK"}.Contains(b.Text)).PerformClick()
+                                    处理(f)
                                 Next
                             End Sub
         计时.Start()
@@ -141,18 +138,19 @@ Module 界面
     ''' <summary>Opens the game client's stand-in window at (x, y) and waits until it can be found.</summary>
     Public Function 开游戏窗口(ByVal x As Integer, ByVal y As Integer) As Process
         Dim p = Process.Start(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "game-standin"), x & " " & y)
-        For i = 1 To 100
-            If ModMem.FindWindow(Nothing, "四国军棋角色版") <> 0 Then Exit For
-            处理消息(50)
-        Next
+        等游戏窗口(True)
         Return p
     End Function
 
     Public Sub 关游戏窗口(ByVal p As Process)
         p.Kill()
         p.WaitForExit()
+        等游戏窗口(False)
+    End Sub
+
+    Private Sub 等游戏窗口(ByVal 存在 As Boolean)
         For i = 1 To 100
-            If ModMem.FindWindow(Nothing, "四国军棋角色版") = 0 Then Exit For
+            If (ModMem.FindWindow(Nothing, "四国军棋角色版") <> 0) = 存在 Then Exit For
             处理消息(50)
         Next
     End Sub
