@@ -330,7 +330,7 @@ Partial Class 工具栏页
         Me.Name = "工具栏页"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "工具栏页"
         Me.TopMost = True
         Me.导航BGM.ResumeLayout(False)

@@ -47,14 +47,14 @@ Public Class 工具栏页
         焦点.Focus()
     End Sub
 
-    Private Sub G标记_click(sender As Object, e As MouseEventArgs) Handles G标记.Click, T标记.Click
+    Private Sub G标记_click(sender As Object, e As EventArgs) Handles G标记.Click, T标记.Click
         My.Forms.主页.标记.PerformClick()
     End Sub
 
-    Private Sub G重记_click(sender As Object, e As MouseEventArgs) Handles G重记.Click, T重记.Click
+    Private Sub G重记_click(sender As Object, e As EventArgs) Handles G重记.Click, T重记.Click
         My.Forms.主页.重记.PerformClick()
     End Sub
-    Private Sub G设置_click(sender As Object, e As MouseEventArgs) Handles G更多.Click, T更多.Click
+    Private Sub G设置_click(sender As Object, e As EventArgs) Handles G更多.Click, T更多.Click
         My.Forms.菜单页.Show()
         My.Forms.菜单页.Left = MousePosition.X
         My.Forms.菜单页.Top = MousePosition.Y
@@ -100,7 +100,7 @@ Public Class 工具栏页
         End If
     End Sub
 
-    Private Sub G开关_Click(sender As Object, e As MouseEventArgs) Handles G开关.Click, T开关.Click
+    Private Sub G开关_Click(sender As Object, e As EventArgs) Handles G开关.Click, T开关.Click
         ' Only G开关.Tag holds the shown/hidden state, even when T开关 is clicked: "1" means 主页 is
         ' shown. T开关 only mirrors it in its text.
         If G开关.Tag = "1" Then
@@ -116,7 +116,7 @@ Public Class 工具栏页
         End If
     End Sub
 
-    Private Sub G颜色_Click(sender As Object, e As MouseEventArgs) Handles G颜色.Click, T颜色.Click
+    Private Sub G颜色_Click(sender As Object, e As EventArgs) Handles G颜色.Click, T颜色.Click
         My.Forms.主页.颜色选择.Show()
         My.Forms.主页.颜色选择.Left = MousePosition.X
         My.Forms.主页.颜色选择.Top = MousePosition.Y
@@ -130,7 +130,7 @@ Public Class 工具栏页
 
     Private Sub 工具栏页_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' When 主页 is tagged "JQL", nothing is saved.
-        If My.Forms.主页.Tag = "JQL" Then Exit Sub
+        If Application.OpenForms("主页")?.Tag = "JQL" Then Exit Sub
         If Me.Left > 0 Then
             WriteINI("启动坐标", "GLEFT", Me.Left, INI文件路径)
         Else

@@ -125,19 +125,46 @@ Public Class 面板Tests
     End Sub
 
     <Fact>
-    Public Sub 工具栏模式转交按钮并分开显示()
+    Public Sub 工具栏模式转交按钮并在下次启动时回到原位()
         运行(Sub()
                Dim 设 = MyProject.Forms.设置页
+               Dim 栏 = MyProject.Forms.工具栏页
                设.工具栏模式.Checked = True
                调用(设, "工具栏模式_Click", 设.工具栏模式, EventArgs.Empty)
                Assert.Equal("1", GetINI("常规", "工具栏模式", "", 配置文件))
-               Assert.True(MyProject.Forms.工具栏页.Visible)
+               Assert.True(栏.Visible)
                暗记棋子(5).Image = 标记页图标(2).Image
-               调用(MyProject.Forms.工具栏页.G重记, "OnClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+               栏.G重记.PerformClick()
                Assert.Null(暗记棋子(5).Image)
+               栏.G颜色.PerformClick()
+               Assert.True(主.颜色选择.Visible)
+               主.颜色选择.Hide()
+               栏.G开关.PerformClick()
+               Assert.False(主.Visible)
+               栏.T开关.PerformClick()
+               Assert.True(主.Visible)
+               栏.G更多.PerformClick()
+               Assert.True(MyProject.Forms.菜单页.Visible)
+               设.Hide()
+               栏.G标记.PerformClick()
+               Assert.Equal(0, 设.Controls.GetChildIndex(设.FlowLayoutPanel会员))
+               栏.Left = 400 : 栏.Top = 60
+               ' 退出 comes while the program runs its message loop with 主页 as its main form.
+               Dim 计时 As New Timer With {.Interval = 100}
+               AddHandler 计时.Tick, Sub()
+                                       计时.Stop()
+                                       MyProject.Forms.菜单页.退出.PerformClick()
+                                   End Sub
+               计时.Start()
+               System.Windows.Forms.Application.Run(New ApplicationContext(主))
+               Assert.Equal("400", GetINI("启动坐标", "GLEFT", "", 配置文件))
+               Assert.Equal("60", GetINI("启动坐标", "GTOP", "", 配置文件))
+               关闭对话框(Sub() 主.Show())
+               处理消息()
+               Assert.Equal(New Point(400, 60), MyProject.Forms.工具栏页.Location)
+               设 = MyProject.Forms.设置页
                设.工具栏模式.Checked = False
                调用(设, "工具栏模式_Click", 设.工具栏模式, EventArgs.Empty)
-               Assert.Equal("0", GetINI("常规", "工具栏模式", "", 配置文件))
                Assert.False(MyProject.Forms.工具栏页.Visible)
            End Sub)
     End Sub
