@@ -561,7 +561,7 @@ Partial Class 设置页
         Me.Controls.Add(Me.GroupBox9)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "设置页"
-        Me.ShowInTaskbar = False
+        Me.ShowInTaskbar = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "设置"
         Me.TopMost = True

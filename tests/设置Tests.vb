@@ -16,8 +16,20 @@ Public Class 设置Tests
     End Property
 
     <Fact>
-    Public Sub 各功能按钮带出自己的分页()
+    Public Sub 打开时在前的是常规且各功能按钮带出自己的分页()
         运行(Sub()
+               ' A settings window as 主页_Load leaves it: shown, hidden and put in the taskbar; then opened.
+               Dim 设 As New 设置页
+               设.Show() : 设.Hide() : 设.ShowInTaskbar = True
+               设.Visible = True
+               设.Location = New Point(0, 0)
+               处理消息()
+               Using 屏 As New Bitmap(1, 1)
+                   Using g = Graphics.FromImage(屏)
+                       g.CopyFromScreen(设.FlowLayoutPanel常规.PointToScreen(New Point(1, 1)), Point.Empty, 屏.Size)
+                   End Using
+                   Assert.Equal(Color.White.ToArgb(), 屏.GetPixel(0, 0).ToArgb())
+               End Using
                Dim 分页 = {(设.Button会员功能, CType(设.FlowLayoutPanel会员, Control)), (设.Button个性装扮, 设.FlowLayoutPanel个性装扮),
                           (设.Button热键, 设.Panel热键), (设.Button关于, 设.Panel关于), (设.Button游戏配置, 设.FlowLayoutPanel游戏设置),
                           (设.Button布局复盘, 设.FlowLayoutPanel布局复盘), (设.Button常规, 设.FlowLayoutPanel常规)}
@@ -26,6 +38,7 @@ Public Class 设置Tests
                    Assert.Equal(0, 设.Controls.GetChildIndex(项.Item2))
                    Assert.Equal(设.FlowLayoutPanel常规.Location, 项.Item2.Location)
                Next
+               设.Dispose()
            End Sub)
     End Sub
 
