@@ -7,6 +7,11 @@ Public Class 检查更新页
         Me.Size = Me.BGM.Size
     End Sub
 
+    ''' <summary>Each time the page is shown it asks the update address again.</summary>
+    Private Sub 检查更新页_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then 自动更新.Enabled = True
+    End Sub
+
     Private Sub 自动更新_Tick(sender As Object, e As EventArgs) Handles 自动更新.Tick
         自动更新.Enabled = False
         Dim 更新地址 As String = GetINI("检查更新", "更新地址", "http://chess-recorder.example/", INI文件路径)

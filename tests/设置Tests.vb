@@ -163,31 +163,40 @@ Public Class 设置Tests
                Assert.NotNull(MyProject.Forms.面板功能介绍页.LOGO.Image)
                调用(MyProject.Forms.面板功能介绍页, "关闭_Click", Nothing, EventArgs.Empty)
                Assert.False(MyProject.Forms.面板功能介绍页.Visible)
-               调用(设, "LinkLabel4_LinkClicked", 设.LinkLabel4, Nothing)
-               Assert.True(页.Visible)
-               Assert.Equal("当前版本：" & 主.版本日期.Text, 页.Label1.Text)
-               Dim 端口 = 空闲端口()
-               WriteINI("检查更新", "更新地址", "http://localhost:" & 端口 & "/", 配置文件)
-               For Each 项 In {("2099.1.0", "发现新版本：2099.1.0"), (主.版本日期.Text, "当前已是最新版本")}
-                   Using 服务 As New Net.HttpListener()
-                       服务.Prefixes.Add("http://localhost:" & 端口 & "/")
-                       服务.Start()
-                       Dim 应答 = Threading.Tasks.Task.Run(Sub()
-                                                             Dim c = 服务.GetContext()
-                                                             Dim b = Text.Encoding.UTF8.GetBytes(项.Item1)
-                                                             c.Response.OutputStream.Write(b, 0, b.Length)
-                                                             c.Response.Close()
-                                                         End Sub)
-                       调用(页, "自动更新_Tick", 页.自动更新, EventArgs.Empty)
-                       应答.Wait()
-                   End Using
-                   Assert.Equal(项.Item2, 页.Label2.Text)
-               Next
-               调用(页, "自动更新_Tick", 页.自动更新, EventArgs.Empty)
-               Assert.Equal("无法检查更新", 页.Label2.Text)
                页.CheckBox1.Checked = False
                调用(页, "CheckBox1_Click", 页.CheckBox1, EventArgs.Empty)
                Assert.Equal("0", GetINI("检查更新", "自动检查", "", 配置文件))
+               Dim 端口 = 空闲端口()
+               WriteINI("检查更新", "更新地址", "http://localhost:" & 端口 & "/", 配置文件)
+               ' The page asks again each time the user opens it: from 关于, from the menu's 升级, with no server.
+               Dim 从关于 As Action = Sub() 调用(设, "LinkLabel4_LinkClicked", 设.LinkLabel4, Nothing)
+               Dim 从菜单 As Action = Sub()
+                                       主.更多.PerformClick()
+                                       MyProject.Forms.菜单页.升级.PerformClick()
+                                   End Sub
+               For Each 项 In {("2099.1.0", "发现新版本：2099.1.0", 从关于), (主.版本日期.Text, "当前已是最新版本", 从菜单), (Nothing, "无法检查更新", 从关于)}
+                   页.Close()
+                   Using 服务 As New Net.HttpListener()
+                       If 项.Item1 IsNot Nothing Then
+                           服务.Prefixes.Add("http://localhost:" & 端口 & "/")
+                           服务.Start()
+                           Threading.Tasks.Task.Run(Sub()
+                                                        Dim c = 服务.GetContext()
+                                                        Dim b = Text.Encoding.UTF8.GetBytes(项.Item1)
+                                                        c.Response.OutputStream.Write(b, 0, b.Length)
+                                                        c.Response.Close()
+                                                    End Sub)
+                       End If
+                       项.Item3()
+                       Assert.True(页.Visible)
+                       Assert.Equal("当前版本：" & 主.版本日期.Text, 页.Label1.Text)
+                       For i = 1 To 60
+                           If 页.Label2.Text = 项.Item2 Then Exit For
+                           处理消息(50)
+                       Next
+                   End Using
+                   Assert.Equal(项.Item2, 页.Label2.Text)
+               Next
                页.Close()
                Assert.False(页.Visible)
            End Sub)
