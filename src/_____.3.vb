@@ -423,7 +423,7 @@ Public Class 布局编辑页
                 Dim 获取游戏目录 = Registry.CurrentUser
                 Dim 游戏目录 = 获取游戏目录.OpenSubKey("Software\Tencent\QQGame\SYS", True)
                 If 游戏目录 IsNot Nothing Then
-                    Dim 获取游戏目录2 = 游戏目录.GetValue("TempestRootDirectory")
+                    Dim 获取游戏目录2 = 游戏目录.GetValue("tempestrootdirectory")
                     SL = 获取游戏目录2 & "\MiniGames\junqiRPG\res\Select.wav"
                     WriteINI("布局编辑", "SelectWAV", SL, INI文件路径)
                     获取声音及配置.Tag = SL

@@ -794,12 +794,12 @@ Partial Class 布局编辑页
         '打开对话框
         '
         Me.打开对话框.FileName = "请选择文件"
-        Me.打开对话框.Filter = "布局文件(JQL)|*JQL"
+        Me.打开对话框.Filter = "布局文件(JQL)|*.jql"
         '
         '保存对话框
         '
         Me.保存对话框.FileName = "QQ四国军棋布局"
-        Me.保存对话框.Filter = "布局文件(JQL)|*JQL"
+        Me.保存对话框.Filter = "布局文件(JQL)|*.jql"
         '
         '选中闪烁
         '

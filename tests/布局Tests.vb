@@ -41,7 +41,9 @@ Public Class 布局Tests
         运行(Sub()
                红色打开()
                Dim 文件夹 = 新文件夹()
-               选择路径(布局文件(文件夹, "甲.jql"), Sub() 调用(编, "打开_Click", 编.调入布局, EventArgs.Empty))
+               编.打开对话框.InitialDirectory = 文件夹
+               Dim 列出 = 选择路径(布局文件(文件夹, "甲.jql"), Sub() 调用(编, "打开_Click", 编.调入布局, EventArgs.Empty))
+               Assert.Contains("甲.jql", 列出)
                Assert.Equal(2, 棋子布局数组(46))
                Assert.Same(红色图(12).Image, 布局棋子(46).Image)
                Assert.False(布局棋子(26).Visible)
@@ -106,7 +108,7 @@ Public Class 布局Tests
                IO.Directory.CreateDirectory(根 & "/子")
                布局文件(根 & "/子", "丙.jql")
                编.随机布局.PerformClick()
-               选择路径(根 & "/丁.jql", Sub() 调用(编, "保存_Click", 编.保存, EventArgs.Empty))
+               选择路径(根 & "/丁", Sub() 调用(编, "保存_Click", 编.保存, EventArgs.Empty))
                Assert.Equal(棋子布局数组, IO.File.ReadAllBytes(根 & "/丁.jql"))
                Dim 配置 = INI文件夹路径 & "jqledit.ini"
                编.选择文件夹.SelectedPath = 根
@@ -123,6 +125,17 @@ Public Class 布局Tests
                Assert.Equal("0", GetINI("布局编辑", "播放声音", "", 配置文件))
                编.播放声音开关.Checked = True
                调用(编, "播放声音开关_Click", 编.播放声音开关, EventArgs.Empty)
+               ' With the game installed and no sound stored yet, the game's own Select.wav is found.
+               Dim 安装 = 游戏已安装(新文件夹())
+               Dim 声音 = 安装 & "\MiniGames\junqiRPG\res\Select.wav"
+               IO.Directory.CreateDirectory(安装 & "MiniGames/junqiRPG/res")
+               IO.File.WriteAllBytes(安装 & "MiniGames/junqiRPG/res/Select.wav", {})
+               WriteINI("布局编辑", "SelectWAV", "", 配置文件)
+               编.获取声音及配置.PerformClick()
+               Assert.Equal(声音, GetINI("布局编辑", "SelectWAV", "", 配置文件))
+               Assert.Equal(声音, 编.获取声音及配置.Tag)
+               调用(编, "棋20_Click", 布局棋子(20), EventArgs.Empty)
+               调用(编, "棋20_Click", 布局棋子(20), EventArgs.Empty)
            End Sub)
     End Sub
 End Class

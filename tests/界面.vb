@@ -89,15 +89,19 @@ Module 界面
     ''' <summary>
     ''' Answers the file or folder dialog that the action opens, as a user choosing 路径 would: the
     ''' file name box gets the path (a folder dialog keeps the SelectedPath the test gave it).
+    ''' Returns the names that the dialog's file list showed.
     ''' </summary>
-    Public Sub 选择路径(ByVal 路径 As String, ByVal 动作 As Action)
+    Public Function 选择路径(ByVal 路径 As String, ByVal 动作 As Action) As List(Of String)
+        Dim 列出 As New List(Of String)
         应答(Sub(f)
                If f.GetType().Name <> "DialogForm" Then Return
+               列出.AddRange(f.Controls.OfType(Of ListView)().SelectMany(Function(l) l.Items.Cast(Of ListViewItem)()).Select(Function(i) i.Text))
                Dim 文件名 = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                If 文件名 IsNot Nothing Then 文件名.Text = 路径
                f.Controls.OfType(Of Button)().First(Function(b) {"Save", "Open", "OK"}.Contains(b.Text)).PerformClick()
            End Sub, 动作)
-    End Sub
+        Return 列出
+    End Function
 
     ''' <summary>Runs the action while every open window is handed to 处理 five times a second.</summary>
     Private Sub 应答(ByVal 处理 As Action(Of Form), ByVal 动作 As Action)
