@@ -9,8 +9,8 @@ Partial Public Class 复盘管理页
             ' Appends the extension only when ".jql" appears nowhere in the chosen path, so
             ' "layout" becomes "layout.jql" while "a.jql.bak" is left as it is.
             If InStr(保存对话框.FileName, ".jql") = 0 Then 保存对话框.FileName &= ".jql"
-            ' The menu item's Tag picks the side whose layout array is written: 0 red, 1 blue, 2
-            ' green, 3 purple. Any other tag writes nothing.
+            ' The clicked menu item picks the side whose layout array is written: red, blue, green
+            ' or purple. (The items' Tags hold the replay's loaded flag, not the side.)
             Select Case Array.IndexOf({保存红方ToolStripMenuItem, 保存蓝方ToolStripMenuItem, 保存绿方ToolStripMenuItem, 保存紫方ToolStripMenuItem}, sender)
                 Case 0
                     File.WriteAllBytes(保存对话框.FileName, 复盘红棋子布局数组)
