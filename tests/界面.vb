@@ -153,8 +153,13 @@ Module 界面
     End Sub
 
     Private Sub 等游戏窗口(ByVal 存在 As Boolean)
+        等到(Function() (ModMem.FindWindow(Nothing, "四国军棋角色版") <> 0) = 存在)
+    End Sub
+
+    ''' <summary>Handles messages until 条件 holds, five seconds at the most.</summary>
+    Public Sub 等到(ByVal 条件 As Func(Of Boolean))
         For i = 1 To 100
-            If (ModMem.FindWindow(Nothing, "四国军棋角色版") <> 0) = 存在 Then Exit For
+            If 条件() Then Exit For
             处理消息(50)
         Next
     End Sub

@@ -190,10 +190,7 @@ Public Class 设置Tests
                        项.Item3()
                        Assert.True(页.Visible)
                        Assert.Equal("当前版本：" & 主.版本日期.Text, 页.Label1.Text)
-                       For i = 1 To 60
-                           If 页.Label2.Text = 项.Item2 Then Exit For
-                           处理消息(50)
-                       Next
+                       等到(Function() 页.Label2.Text = 项.Item2)
                    End Using
                    Assert.Equal(项.Item2, 页.Label2.Text)
                Next
