@@ -2387,7 +2387,7 @@ Partial Class 复盘管理页
         '打开对话框
         '
         Me.打开对话框.FileName = "请选择文件"
-        Me.打开对话框.Filter = "布局文件(JGS)|*JGS"
+        Me.打开对话框.Filter = "布局文件(JGS)|*.jgs"
         '
         '保存复盘选择
         '
@@ -2428,7 +2428,7 @@ Partial Class 复盘管理页
         '保存对话框
         '
         Me.保存对话框.FileName = "QQ四国军棋布局"
-        Me.保存对话框.Filter = "布局文件(JQL)|*JQL"
+        Me.保存对话框.Filter = "布局文件(JQL)|*.jql"
         '
         '焦点
         '

@@ -66,9 +66,17 @@ Public Class 复盘Tests
                Assert.Equal("无", 复.Label绿姓名.Text)
                Assert.Same(红色图(12).Image, 复盘红布局棋子(46).Image)
                Assert.Same(蓝色图(12).Image, 复盘蓝布局棋子(48).Image)
+               IO.File.WriteAllText(IO.Path.Combine(文件夹, "说明.txt"), "")
+               IO.File.WriteAllBytes(IO.Path.Combine(文件夹, "旧.jql"), 布局Tests.规则布局())
                Dim 红方 = IO.Path.Combine(文件夹, "红方.jql")
-               选择路径(红方, Sub() 调用(复, "保存红方ToolStripMenuItem_Click", 复.保存红方ToolStripMenuItem, EventArgs.Empty))
+               复.保存对话框.InitialDirectory = 文件夹
+               Assert.Contains("旧.jql", 选择路径(红方, Sub() 调用(复, "保存红方ToolStripMenuItem_Click", 复.保存红方ToolStripMenuItem, EventArgs.Empty)))
                Assert.Equal(2, IO.File.ReadAllBytes(红方)(46))
+               Dim 二局 = 复盘文件(文件夹, "二局.jgs", Now)
+               复.打开对话框.InitialDirectory = 文件夹
+               Assert.Equal({"一局.jgs", "二局.jgs"}, 选择路径(二局, Sub() 调用(复, "调入复盘_Click", 复.调入复盘, EventArgs.Empty)).OrderBy(Function(f) f, StringComparer.Ordinal).ToArray())
+               Assert.Equal("当前复盘：二局.jgs", 复.Label当前复盘.Text)
+               Assert.Same(蓝色图(12).Image, 复盘蓝布局棋子(48).Image)
                调用(复, "ToolStripMenuItem1_Click", 复.编辑蓝ToolStripMenuItem, EventArgs.Empty)
                Assert.True(MyProject.Forms.布局编辑页.Visible)
                Assert.Equal(2, 棋子布局数组(48))
