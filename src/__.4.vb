@@ -106,6 +106,7 @@ Partial Public Class 主页
     ''' </summary>
     Private Sub 更多_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 更多.Click, T更多.Click
         菜单页.Show()
+        菜单页.BringToFront()
         菜单页.Left = MousePosition.X
         菜单页.Top = Control.MousePosition.Y
     End Sub
@@ -278,6 +279,7 @@ Partial Public Class 主页
 
         If e.Button = MouseButtons.Right Then
             菜单页.Show()
+            菜单页.BringToFront()
             菜单页.Left = MousePosition.X
             菜单页.Top = Control.MousePosition.Y
         End If
@@ -334,6 +336,7 @@ Partial Public Class 主页
     ''' </summary>
     Private Sub 托盘_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 托盘.MouseDown
         菜单页.Show()
+        菜单页.BringToFront()
         菜单页.Left = MousePosition.X - 菜单页.Width
         菜单页.Top = Control.MousePosition.Y - 菜单页.Height
     End Sub

@@ -1,16 +1,15 @@
 Public Class 菜单页
 
     ''' <summary>
-    ''' Sizes the panel to the title width plus 2 and to the height of the title, membership row,
-    ''' two button rows and exit row plus 2, so 36+34+65*2+35+2 gives 237 by 152. The form takes
-    ''' that size, which leaves the extra buttons placed further right outside it, then sits just
-    ''' above and left of the screen origin.
+    ''' Sizes the panel to two buttons' width plus 2 and to the height of the title, membership row,
+    ''' two button rows and exit row plus 2, so 36+34+65*2+35+2 gives 237 by 152. The form's client
+    ''' area takes that size, which leaves the extra buttons placed further right outside it, then
+    ''' sits just above and left of the screen origin.
     ''' </summary>
     Private Sub 托盘菜单页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        BGM.Width = 标题.Width + 2
+        BGM.Width = 打开设置.Width * 2 + 2
         BGM.Height = 标题.Height + 会员BGM.Height + 布局编辑.Height * 2 + 退出.Height + 2
-        Me.Width = BGM.Width
-        Me.Height = BGM.Height
+        Me.ClientSize = BGM.Size
         Me.Top = 0 - Me.Height
         Me.Left = 0 - Me.Width
     End Sub

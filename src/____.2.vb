@@ -56,6 +56,7 @@ Public Class 工具栏页
     End Sub
     Private Sub G设置_click(sender As Object, e As EventArgs) Handles G更多.Click, T更多.Click
         My.Forms.菜单页.Show()
+        My.Forms.菜单页.BringToFront()
         My.Forms.菜单页.Left = MousePosition.X
         My.Forms.菜单页.Top = MousePosition.Y
     End Sub
@@ -95,6 +96,7 @@ Public Class 工具栏页
         ' A right click opens the same menu as 更多, at the cursor.
         If e.Button = Windows.Forms.MouseButtons.Right Then
             My.Forms.菜单页.Show()
+            My.Forms.菜单页.BringToFront()
             My.Forms.菜单页.Left = MousePosition.X
             My.Forms.菜单页.Top = MousePosition.Y
         End If

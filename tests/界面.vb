@@ -119,6 +119,16 @@ Module 界面
         End Try
     End Sub
 
+    ''' <summary>The colour the screen shows at a point, as the user sees it.</summary>
+    Public Function 屏幕色(ByVal 点 As Point) As Color
+        Using 屏 As New Bitmap(1, 1)
+            Using g = Graphics.FromImage(屏)
+                g.CopyFromScreen(点, Point.Empty, 屏.Size)
+            End Using
+            Return 屏.GetPixel(0, 0)
+        End Using
+    End Function
+
     Public Function 新文件夹() As String
         Dim 路径 = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(路径)

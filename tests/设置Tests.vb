@@ -24,12 +24,7 @@ Public Class 设置Tests
                设.Visible = True
                设.Location = New Point(0, 0)
                处理消息()
-               Using 屏 As New Bitmap(1, 1)
-                   Using g = Graphics.FromImage(屏)
-                       g.CopyFromScreen(设.FlowLayoutPanel常规.PointToScreen(New Point(1, 1)), Point.Empty, 屏.Size)
-                   End Using
-                   Assert.Equal(Color.White.ToArgb(), 屏.GetPixel(0, 0).ToArgb())
-               End Using
+               Assert.Equal(Color.White.ToArgb(), 屏幕色(设.FlowLayoutPanel常规.PointToScreen(New Point(1, 1))).ToArgb())
                Dim 分页 = {(设.Button会员功能, CType(设.FlowLayoutPanel会员, Control)), (设.Button个性装扮, 设.FlowLayoutPanel个性装扮),
                           (设.Button热键, 设.Panel热键), (设.Button关于, 设.Panel关于), (设.Button游戏配置, 设.FlowLayoutPanel游戏设置),
                           (设.Button布局复盘, 设.FlowLayoutPanel布局复盘), (设.Button常规, 设.FlowLayoutPanel常规)}

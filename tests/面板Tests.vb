@@ -100,8 +100,21 @@ Public Class 面板Tests
     Public Sub 更多和托盘菜单()
         运行(Sub()
                Dim 菜单 = MyProject.Forms.菜单页
+               ' As 主页_Load leaves them: the menu shown off-screen and the panel shown above it.
+               菜单.Show() : 主.BringToFront()
+               Cursor.Position = 主.更多.PointToScreen(New Point(5, 5))
                主.更多.PerformClick()
+               处理消息()
                Assert.True(菜单.Visible)
+               For Each 项 In {菜单.打开设置, 菜单.个性装扮, 菜单.布局编辑, 菜单.复盘管理, 菜单.反馈, 菜单.退出}
+                   Dim 区 = 菜单.RectangleToClient(项.RectangleToScreen(项.ClientRectangle))
+                   ' The height sum leaves out the rows' 1-px margins, so the last row ends 1 px lower, as designed.
+                   区.Height -= 1
+                   Assert.True(菜单.ClientRectangle.Contains(区), 项.Text)
+               Next
+               Dim 重叠 = 菜单.打开设置.PointToScreen(New Point(2, 2))
+               Assert.True(主.Bounds.Contains(重叠))
+               Assert.Equal(Color.White.ToArgb(), 屏幕色(重叠).ToArgb())
                菜单.打开设置.PerformClick()
                Assert.True(MyProject.Forms.设置页.Visible)
                Assert.False(菜单.Visible)
