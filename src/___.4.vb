@@ -382,10 +382,13 @@ Partial Public Class 设置页
     End Sub
 
     Private Sub 自动更换面板颜色_Click(sender As Object, e As EventArgs) Handles 自动更换面板颜色.Click
-        ' Setting Checked in code raises CheckedChanged, not Click, so here the free box only
-        ' changes what it shows; its own handler's file write and main-form change do not run.
+        ' Setting Checked in code raises CheckedChanged, not Click, so the free box's own handler
+        ' does not run: its file entry and the main form's timer are turned off here, as its own
+        ' handler does when it is unticked.
         If 自动更换面板颜色免费.Checked = True Then
             自动更换面板颜色免费.Checked = False
+            WriteINI("常规", "自动换色", "0", INI文件路径)
+            My.Forms.主页.自动换色免费.Enabled = False
         End If
         ' Saves under VIP/自动换色, turns the process monitor's 自动换色 component on or off, and lets the
         ' repaint-on-colour-change option be used only while this is on.

@@ -221,6 +221,17 @@ Public Class 面板Tests
                设.游戏未运行时隐藏面板.Checked = False
                Assert.True(主.Visible)
                Assert.Equal("0", GetINI("常规", "自动跟踪", "", 配置文件))
+               ' The members' auto colour takes the free one's place, in its timer and in the file.
+               设.自动更换面板颜色免费.Checked = True
+               调用(设, "自动更换面板颜色免费_Click", 设.自动更换面板颜色免费, EventArgs.Empty)
+               Assert.True(主.自动换色免费.Enabled)
+               设.自动更换面板颜色.Checked = True
+               调用(设, "自动更换面板颜色_Click", 设.自动更换面板颜色, EventArgs.Empty)
+               Assert.False(设.自动更换面板颜色免费.Checked)
+               Assert.False(主.自动换色免费.Enabled)
+               Assert.Equal("0", GetINI("常规", "自动换色", "", 配置文件))
+               设.自动更换面板颜色.Checked = False
+               调用(设, "自动更换面板颜色_Click", 设.自动更换面板颜色, EventArgs.Empty)
            End Sub)
     End Sub
 
