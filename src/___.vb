@@ -91,8 +91,8 @@ Public Class 菜单页
     Private Sub 复盘管理_Click(sender As Object, e As EventArgs) Handles 复盘管理.Click
         复盘管理页.Show()
         ShowWindow(复盘管理页.Handle, 9)
-        复盘管理页.Top = (My.Computer.Screen.Bounds.Height - 设置页.Height) / 2
-        复盘管理页.Left = (My.Computer.Screen.Bounds.Width - 设置页.Width) / 2
+        复盘管理页.Top = (My.Computer.Screen.Bounds.Height - 复盘管理页.Height) / 2
+        复盘管理页.Left = (My.Computer.Screen.Bounds.Width - 复盘管理页.Width) / 2
 
         Me.Hide()
     End Sub

@@ -210,10 +210,13 @@ Public Class 布局编辑页
 
             Dim 注册表储存空间 = 注册表.CreateSubKey(".jql") '扩展名注册表位置
             注册表储存空间.SetValue("", "jqlfile") '写入注册文件类型的扩展名，，创建一个文件类型标识符为jqlfile的键
+            注册表储存空间.Close()
             注册表储存空间 = 注册表.CreateSubKey("jqlfile") '创建一个记录文件类型图标位置的一个子关键字defaulticon
             注册表储存空间.SetValue("DefaultIcon", "") '记录文件图标位置。
+            注册表储存空间.Close()
             注册表储存空间 = 注册表.CreateSubKey("jqlfile\shell\open\command")
             注册表储存空间.SetValue("", """" + Application.ExecutablePath + """ ""%1""")
+            注册表储存空间.Close()
             MsgBox("已关联布局文件.JQL！", MsgBoxStyle.Information, "已关联！")
             设置BGM.Visible = Not 设置BGM.Visible
         Catch ex As Exception
@@ -620,10 +623,10 @@ Public Class 布局编辑页
         Try
             Directorys = Directory.GetDirectories(当前目录)
             For i = 0 To Directorys.GetUpperBound(0)
-                ' The first subfolder whose path contains "$" or "System" ends the loop, so that
-                ' folder and its later siblings are skipped.
+                ' A subfolder whose path contains "$" or "System" is skipped; its later siblings are
+                ' still added.
                 If InStr(Directorys(i), "$") <> 0 Or InStr(Directorys(i), "System") <> 0 Then
-                    Exit For
+                    Continue For
                 End If
                 AddDirectory(当前目录, Directorys(i), ExpandNode)
             Next
