@@ -473,6 +473,7 @@ Partial Public Class 主页
                 Dim RK1 As RegistryKey = RK.OpenSubKey("software\tencent\qqgame\sys", True)
                 If RK1 IsNot Nothing Then
                     Dim K As Object = RK1.GetValue("tempestrootdirectory")
+                    RK1.Close()
                     设置页.QQ游戏目录.Text = K
 
                     Dim 配置文件 As String = 设置页.QQ游戏目录.Text

@@ -46,15 +46,18 @@ Partial Public Class 设置页
             '注册.jql后缀的文件
             regS = regM.CreateSubKey(".jql")
             regS.SetValue("", "jqlfile")
+            regS.Close()
             '写入注册表表
             regS = regM.CreateSubKey("jqlfile")
             regS.SetValue("DefaultIcon", "")
+            regS.Close()
             '写入注册表表
             regS = regM.CreateSubKey("jqlfile\shell\open\command")
             ' Quoting both parts keeps paths with spaces intact. For example, opening D:\my
             ' games\a.jql runs "C:\Tools\app.exe" "D:\my games\a.jql", because the shell replaces
             ' %1 with the file's path.
             regS.SetValue("", """" & Application.ExecutablePath & """ ""%1""")
+            regS.Close()
 
             MsgBox("已关联布局文件.JQL！", vbInformation, "已关联！")
         Catch ex As Exception

@@ -46,9 +46,9 @@ Public Class 进程监控页
         Select Case 当前换色颜色
             Case 1 '红色
                 窗体句柄 = 0
-            Case 2 '蓝色
+            Case 2 '绿色
                 窗体句柄 = 2
-            Case 3 '绿色
+            Case 3 '蓝色
                 窗体句柄 = 1
             Case 4 '紫色
                 窗体句柄 = 3
@@ -304,6 +304,7 @@ Public Class 进程监控页
                     .StartInfo.WindowStyle = ProcessWindowStyle.Normal
                     .StartInfo.FileName = e.FullPath
                     .Start()
+                    .Dispose()
                 End With
             End If
             If 设置页.记录对战QQ.Checked And 游戏信息页.Visible Then
