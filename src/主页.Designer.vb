@@ -41,7 +41,7 @@ Partial Class 主页
         Me.T开关 = New System.Windows.Forms.Button()
         Me.T更多 = New System.Windows.Forms.Button()
         Me.设置M = New System.Windows.Forms.Button()
-        Me.ZYPIV = New System.Windows.Forms.Button()
+        Me.焦点 = New System.Windows.Forms.Button()
         Me.定义数组 = New System.Windows.Forms.Button()
         Me.加载配置 = New System.Windows.Forms.Button()
         Me.注册热键 = New System.Windows.Forms.Button()
@@ -1987,13 +1987,13 @@ Partial Class 主页
         Me.设置M.Text = "设"
         Me.设置M.UseVisualStyleBackColor = False
         '
-        'ZYPIV
+        '焦点
         '
-        Me.ZYPIV.Location = New System.Drawing.Point(-100, -100)
-        Me.ZYPIV.Name = "ZYPIV"
-        Me.ZYPIV.Size = New System.Drawing.Size(1, 1)
-        Me.ZYPIV.TabIndex = 1
-        Me.ZYPIV.UseVisualStyleBackColor = True
+        Me.焦点.Location = New System.Drawing.Point(-100, -100)
+        Me.焦点.Name = "焦点"
+        Me.焦点.Size = New System.Drawing.Size(1, 1)
+        Me.焦点.TabIndex = 1
+        Me.焦点.UseVisualStyleBackColor = True
         '
         '定义数组
         '
@@ -2200,7 +2200,7 @@ Partial Class 主页
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.SteelBlue
         Me.ClientSize = New System.Drawing.Size(264, 241)
-        Me.Controls.Add(Me.ZYPIV)
+        Me.Controls.Add(Me.焦点)
         Me.Controls.Add(Me.定义数组)
         Me.Controls.Add(Me.加载配置)
         Me.Controls.Add(Me.注册热键)

@@ -21,47 +21,47 @@ Partial Public Class 主页
 
     Private Sub PictureBox55_Click(sender As Object, e As MouseEventArgs) Handles PictureBox57.Click, PictureBox56.Click, PictureBox55.Click, PictureBox64.Click, PictureBox63.Click, PictureBox62.Click, PictureBox61.Click, PictureBox60.Click, PictureBox59.Click, PictureBox58.Click, PictureBox89.Click, PictureBox88.Click, PictureBox87.Click, PictureBox86.Click, PictureBox85.Click, PictureBox84.Click, PictureBox83.Click, PictureBox82.Click, PictureBox81.Click, PictureBox80.Click, PictureBox79.Click, PictureBox78.Click, PictureBox77.Click, PictureBox76.Click, PictureBox75.Click, PictureBox74.Click, PictureBox73.Click, PictureBox72.Click, PictureBox71.Click, PictureBox70.Click, PictureBox69.Click, PictureBox68.Click, PictureBox67.Click, PictureBox66.Click, PictureBox65.Click, PictureBox97.Click, PictureBox96.Click, PictureBox95.Click, PictureBox94.Click, PictureBox93.Click, PictureBox92.Click, PictureBox91.Click, PictureBox90.Click, PictureBox102.Click, PictureBox101.Click, PictureBox100.Click, PictureBox99.Click, PictureBox98.Click
         '鼠标中间标记(掀开暗棋)
-        Dim RVALUE4, RVALUE5 As Integer
-        Dim OLDPOS As String = sender.tag
-        RVALUE4 = OLDPOS.Substring(0, 2)
-        RVALUE5 = OLDPOS.Substring(2)
+        Dim 双明图标, 四暗图标 As Integer
+        Dim tagText As String = sender.tag
+        双明图标 = tagText.Substring(0, 2)
+        四暗图标 = tagText.Substring(2)
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If 设置页.双明.Checked Then
                 If sender.IMAGE Is Nothing Then
-                    sender.IMAGE = 明记棋子图标(RVALUE4).Image
+                    sender.IMAGE = 明记棋子图标(双明图标).Image
                 Else
                     sender.IMAGE = Nothing
                 End If
             Else
                 If sender.IMAGE Is Nothing Then
-                    sender.IMAGE = 明记棋子图标(RVALUE5).Image
+                    sender.IMAGE = 明记棋子图标(四暗图标).Image
                 Else
                     sender.IMAGE = Nothing
                 End If
             End If
-            sender.sizemode = 3
+            sender.sizemode = PictureBoxSizeMode.CenterImage
             sender.waitonload = False
         Else
             If sender.IMAGE IsNot Nothing Then
                 If sender.waitonload = False Then
                     If 设置页.双明.Checked Then
-                        sender.IMAGE = 明记棋子图标(RVALUE4).InitialImage
+                        sender.IMAGE = 明记棋子图标(双明图标).InitialImage
                     Else
-                        sender.IMAGE = 明记棋子图标(RVALUE5).InitialImage
+                        sender.IMAGE = 明记棋子图标(四暗图标).InitialImage
                     End If
                     sender.waitonload = True
                 Else
                     If 设置页.双明.Checked Then
-                        sender.IMAGE = 明记棋子图标(RVALUE4).Image
+                        sender.IMAGE = 明记棋子图标(双明图标).Image
                     Else
-                        sender.IMAGE = 明记棋子图标(RVALUE5).Image
+                        sender.IMAGE = 明记棋子图标(四暗图标).Image
                     End If
                     sender.waitonload = False
                 End If
-                If sender.sizemode = 0 Then
-                    sender.sizemode = 3
+                If sender.sizemode = PictureBoxSizeMode.Normal Then
+                    sender.sizemode = PictureBoxSizeMode.CenterImage
                 Else
-                    sender.sizemode = 0
+                    sender.sizemode = PictureBoxSizeMode.Normal
                 End If
             End If
         End If
@@ -99,15 +99,15 @@ Partial Public Class 主页
         布局记录文件夹路径 = INI文件夹路径 & "布局记录\"
         获取QQ游戏目录.PerformClick()
 
-        Dim Rvalue1 As String = Command()
+        Dim 启动参数 As String = Command()
 
         Me.Width = 1 '先设为最小尺寸
         Me.Height = 1
         Me.Left = 0 - Me.Width '移到左上角
         Me.Top = 0 - Me.Height '即使是首次运行，Xy尺寸在最小只会后移动半个长宽
-        If Rvalue1 = "布局编辑器" Or InStr(Rvalue1, ".jql") Then '新建或打开布局文件
+        If 启动参数 = "布局编辑器" Or InStr(启动参数, ".jql") Then '新建或打开布局文件
             Me.Tag = "JQL"
-            Dim JQLDZ As String = Replace(Rvalue1, """", "")
+            Dim JQLDZ As String = Replace(启动参数, """", "")
             布局编辑页.Show()
             布局编辑页.BGM.BackgroundImage = 设置页.PF2.BackgroundImage
             Timer启动参数.Enabled = True
@@ -116,7 +116,7 @@ Partial Public Class 主页
                 布局编辑页.加载布局文件.PerformClick()
             End If
             Exit Sub
-        ElseIf Rvalue1 = "复盘管理器" Then
+        ElseIf 启动参数 = "复盘管理器" Then
             Me.Tag = "JQL"
             复盘管理页.Show()
             复盘管理页.BGM.BackgroundImage = 设置页.PF2.BackgroundImage
@@ -212,11 +212,11 @@ Partial Public Class 主页
     End Sub
 
     Private Sub 自动跟踪_Tick(sender As Object, e As EventArgs) Handles 自动跟踪.Tick
-        Dim Rvalue3 As Integer = FindWindow(vbNullString, "四国军棋角色版")
+        Dim 游戏窗口 As Integer = FindWindow(vbNullString, "四国军棋角色版")
         If 工具栏页.G开关.Tag = "0" Or 开关.Tag = "0" Then Exit Sub
-        If Rvalue3 <> 0 Then
+        If 游戏窗口 <> 0 Then
             Dim lpRect As RECT
-            GetWindowRect(Rvalue3, lpRect)
+            GetWindowRect(游戏窗口, lpRect)
             If Me.Visible = False Then Me.Visible = True
             工具栏页.G开关.Image = 图片资源页.展开状态图标.Image
             工具栏页.G开关.Tag = "1"
@@ -263,7 +263,7 @@ Partial Public Class 主页
         标记选中的棋子 = sender
     End Sub
 
-    Private Sub ZYPIV_Click(sender As Object, e As EventArgs) Handles ZYPIV.Click
+    Private Sub 焦点_Click(sender As Object, e As EventArgs) Handles 焦点.Click
 
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class 主页
     Friend WithEvents 导航BGM As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents 重记 As System.Windows.Forms.Button
     Friend WithEvents 明记面板 As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents ZYPIV As System.Windows.Forms.Button
+    Friend WithEvents 焦点 As System.Windows.Forms.Button
     Friend WithEvents 托盘 As System.Windows.Forms.NotifyIcon
     Friend WithEvents 自动跟踪 As System.Windows.Forms.Timer
     Friend WithEvents 首次运行 As System.Windows.Forms.CheckBox
@@ -293,7 +293,7 @@ Partial Public Class 主页
     End Sub
 
     Private Sub 标记_Click(sender As Object, e As EventArgs) Handles 标记.Click, T标记.Click
-        ZYPIV.Focus()
+        焦点.Focus()
         Dim v, s As String, ap, a2, vv, m, m2 As Integer
         v = 会员购买激活页.激活码.Text
         s = 设置页.ACT.Tag

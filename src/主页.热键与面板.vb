@@ -306,18 +306,18 @@ Partial Public Class 主页
         ' Negative coordinates are stored as 0. For example, Left -15 is saved as "0", so the next
         ' start places the window at the screen edge.
         If Me.Left > 0 Then
-            WriteINI("启动坐标", "LEFT", CType(Me.Left, String), INI文件路径)
+            WriteINI("启动坐标", "LEFT", Me.Left, INI文件路径)
         Else
-            WriteINI("启动坐标", "LEFT", CType(0, String), INI文件路径)
+            WriteINI("启动坐标", "LEFT", "0", INI文件路径)
         End If
         If Me.Top > 0 Then
-            WriteINI("启动坐标", "TOP", CType(Me.Top, String), INI文件路径)
+            WriteINI("启动坐标", "TOP", Me.Top, INI文件路径)
         Else
-            WriteINI("启动坐标", "TOP", CType(0, String), INI文件路径)
+            WriteINI("启动坐标", "TOP", "0", INI文件路径)
         End If
 
         ' Stores whether the panels are expanded ("1") so the next start can restore that state.
-        WriteINI("启动", "展开收起", CType(开关.Tag, String), INI文件路径)
+        WriteINI("启动", "展开收起", 开关.Tag, INI文件路径)
         ' Any error while releasing the eight hotkeys is swallowed so it cannot block closing.
         Try
             UnRegisterHotKey(Me.Handle, 0)
@@ -341,10 +341,10 @@ Partial Public Class 主页
         菜单页.Top = Control.MousePosition.Y - 菜单页.Height
     End Sub
     ''' <summary>
-    ''' Whenever one of these buttons receives focus, the focus is handed straight to ZYPIV.
+    ''' Whenever one of these buttons receives focus, the focus is handed straight to 焦点.
     ''' </summary>
     Private Sub 重记_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 重记.GotFocus, 颜色.GotFocus, 标记.GotFocus, 开关.GotFocus, 更多.GotFocus, 设置M.GotFocus, T重记.GotFocus, T颜色.GotFocus, T标记.GotFocus, T开关.GotFocus, T更多.GotFocus
-        ZYPIV.Focus()
+        焦点.Focus()
     End Sub
     ''''﹣﹣﹣﹣﹣_______﹣﹣____________主页_鼠标移入退出﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣﹣
     Private Sub 主页_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
@@ -368,7 +368,7 @@ Partial Public Class 主页
         Dim B As String = 会员购买激活页.激活码.Text
         Dim A As String = 设置页.ACT.Tag
         If StrReverse(B) <> A Then Exit Sub
-        Res = FindWindow(Nothing, ("四国军棋角色版"))
+        Res = FindWindow(Nothing, "四国军棋角色版")
         If Res <> 0 Then
             sender.tag = "N"
         Else
@@ -498,19 +498,18 @@ Partial Public Class 主页
         Dim 复盘目录 As String = GetINI("public", "SavePath", "", 游戏INI文件路径)
         WriteINI("QQ游戏", "复盘目录", 复盘目录, 信息文件)
 
-        Dim DirPath As String = 复盘目录
         ' A trailing backslash is added when it is missing, so "abc" becomes "abc\". An empty path
         ' leaves the settings box unchanged but is still passed to the replay browser and the file
         ' watcher.
-        If Not DirPath = "" Then
-            If Not DirPath.Substring(DirPath.Length - 1, 1) = "\" Then
-                DirPath += "\"
+        If Not 复盘目录 = "" Then
+            If Not 复盘目录.Substring(复盘目录.Length - 1, 1) = "\" Then
+                复盘目录 += "\"
             End If
-            设置页.复盘路径TextBox.Text = DirPath
+            设置页.复盘路径TextBox.Text = 复盘目录
 
         End If
-        复盘管理页.TextBox快速浏览目录.Text = DirPath
-        进程监控页.复盘监控.Path = DirPath
+        复盘管理页.TextBox快速浏览目录.Text = 复盘目录
+        进程监控页.复盘监控.Path = 复盘目录
     End Sub
 
     ''' <summary>
