@@ -27,15 +27,13 @@ Public Class 小贴士页
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
         Dim sRect As RECT
-        Dim aa As Integer, bb As String = Nothing, cc As String = Nothing
-        bb = "四国军棋角色版"
         ' A null class name makes FindWindow match on the window title alone.
-        aa = ModMem.FindWindow(cc, bb)
-        If aa <> 0 Then
+        Dim 游戏窗口 As Integer = ModMem.FindWindow(Nothing, "四国军棋角色版")
+        If 游戏窗口 <> 0 Then
             ' The bar is shown only while the game window is in front. Its top edge is placed at
             ' the game window's bottom, aligned with its left edge.
-            If aa = GetForegroundWindow() Then
-                GetWindowRect(aa, sRect)
+            If 游戏窗口 = GetForegroundWindow() Then
+                GetWindowRect(游戏窗口, sRect)
                 If Me.Visible = False Then
                     Me.Visible = True
                 End If

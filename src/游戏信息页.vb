@@ -9,9 +9,9 @@ Public Class 游戏信息页
 
     Private Sub 查找窗口_Tick(sender As Object, e As EventArgs) Handles 查找窗口.Tick
         Dim sRect As RECT
-        Dim aa As Integer = ModMem.FindWindow(Nothing, "四国军棋角色版")
-        If aa <> 0 AndAlso aa = GetForegroundWindow() Then
-            GetWindowRect(aa, sRect)
+        Dim 游戏窗口 As Integer = ModMem.FindWindow(Nothing, "四国军棋角色版")
+        If 游戏窗口 <> 0 AndAlso 游戏窗口 = GetForegroundWindow() Then
+            GetWindowRect(游戏窗口, sRect)
             Me.Visible = True
             Me.Top = sRect.Top
             Me.Left = sRect.Right

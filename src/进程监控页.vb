@@ -36,70 +36,68 @@ Public Class 进程监控页
         Dim 位 As String = 设置页.ACT.Tag
         ' Nothing happens unless the activation code text, reversed, equals the tag on 设置页.ACT.
         If StrReverse(码) <> 位 Then Exit Sub
-        Dim 空 As String = "四国军棋角色版"
         Dim 当前进程 As Integer
         Dim 当前窗体 As Integer
-        Dim 窗体句柄 As Integer
-        Dim 头 As String = Nothing
-        当前窗体 = ModMem.FindWindow(头, 空)
-        ' Maps 当前换色颜色 1–4 to seat numbers 1→0, 2→2, 3→1, 4→3; any other value leaves 窗体句柄 at 0.
+        Dim 面板颜色 As Integer
+        当前窗体 = ModMem.FindWindow(Nothing, "四国军棋角色版")
+        ' Maps 当前换色颜色 1–4 to seat numbers 1→0, 2→2, 3→1, 4→3; any other value leaves 面板颜色 at 0.
         Select Case 当前换色颜色
             Case 1 '红色
-                窗体句柄 = 0
+                面板颜色 = 0
             Case 2 '绿色
-                窗体句柄 = 2
+                面板颜色 = 2
             Case 3 '蓝色
-                窗体句柄 = 1
+                面板颜色 = 1
             Case 4 '紫色
-                窗体句柄 = 3
+                面板颜色 = 3
         End Select
         If 当前窗体 Then
             Call GetWindowThreadProcessId(当前窗体, 当前进程)
             ' A zero process id means the window could not be resolved, so the tick ends before
             ' any memory is opened.
             If 当前进程 = 0 Then Exit Sub
-            Dim 我 As Integer
+            Dim 进程句柄 As Integer
             Dim 当前棋局状态 As String
-            Dim 当前回合 As Integer
+            Dim 游戏颜色 As Integer
             Dim 当前方位 As Integer
             ' Any failure while opening or reading the process is swallowed, so the timer simply
             ' retries on its next tick.
             Try
-                我 = OpenProcess(&H1F0FFF, 0, 当前进程)
-                当前回合 = ReadAddress(我, 4840772)
-                当前方位 = ReadAddress(我, 4840840)
-                当前棋局状态 = ReadAddress(我, 4629016) '是否在局中
+                进程句柄 = OpenProcess(&H1F0FFF, 0, 当前进程)
+                游戏颜色 = ReadAddress(进程句柄, 4840772)
+                当前方位 = ReadAddress(进程句柄, 4840840)
+                当前棋局状态 = ReadAddress(进程句柄, 4629016) '是否在局中
                 ' The in-game flag is read as an integer and held as text, so the test is against
                 ' the string "0".
                 If 当前棋局状态 <> "0" Then
                     If 当前方位 > 0 Then
-                        ' The value read into 当前回合 selects the colour: 0 red, 1 blue, 2 green, 3
+                        ' The value read into 游戏颜色 selects the colour: 0 red, 1 blue, 2 green, 3
                         ' purple.
-                        Select Case 当前回合
+                        Select Case 游戏颜色
                             Case 0
                                 ' Clicks again when either the last switch or the mapped current
                                 ' colour differs from the value read. Example: after a switch to
-                                ' red 换过的颜色 is 0, so a later read of 0 clicks again only if 窗体句柄
+                                ' red 换过的颜色 is 0, so a later read of 0 clicks again only if 面板颜色
                                 ' is not 0.
-                                If 换过的颜色 <> 当前回合 OrElse 窗体句柄 <> 当前回合 Then
+                                If 换过的颜色 <> 游戏颜色 OrElse 面板颜色 <> 游戏颜色 Then
                                     主页.红色ToolStripMenuItem.PerformClick()
                                     If 设置页.自动换色时重记面板.Checked Then 主页.重记.PerformClick()
                                     换过的颜色 = 0
                                 End If
                             Case 1
-                                If 换过的颜色 <> 当前回合 OrElse 窗体句柄 <> 当前回合 Then
+                                If 换过的颜色 <> 游戏颜色 OrElse 面板颜色 <> 游戏颜色 Then
                                     主页.蓝色ToolStripMenuItem.PerformClick()
                                     If 设置页.自动换色时重记面板.Checked Then 主页.重记.PerformClick()
                                     换过的颜色 = 1
                                 End If
                             Case 2
-                                If 换过的颜色 <> 当前回合 OrElse 窗体句柄 <> 当前回合 Then
+                                If 换过的颜色 <> 游戏颜色 OrElse 面板颜色 <> 游戏颜色 Then
                                     主页.绿色ToolStripMenuItem.PerformClick()
                                     If 设置页.自动换色时重记面板.Checked Then 主页.重记.PerformClick()
                                     换过的颜色 = 2
                                 End If
                             Case 3
-                                If 换过的颜色 <> 当前回合 OrElse 窗体句柄 <> 当前回合 Then
+                                If 换过的颜色 <> 游戏颜色 OrElse 面板颜色 <> 游戏颜色 Then
                                     主页.紫色ToolStripMenuItem.PerformClick()
                                     If 设置页.自动换色时重记面板.Checked Then 主页.重记.PerformClick()
                                     换过的颜色 = 3
@@ -114,7 +112,7 @@ Public Class 进程监控页
                         End If
                     End If
                 End If
-                CloseHandle(我)
+                CloseHandle(进程句柄)
             Catch
             End Try
         End If
@@ -123,20 +121,18 @@ Public Class 进程监控页
     ''' Classifies each client window once, when it first appears.
     ''' </summary>
     Private Sub 自动标记窗口查找分类_Tick(sender As Object, e As EventArgs) Handles 自动标记窗口查找分类.Tick
-        Dim 空 As String = "四国军棋角色版"
-        Dim 头 As String = Nothing
         Dim 当前进程 As Integer
         Dim 当前窗体 As Integer
-        Dim 我 As Integer
-        Dim 新增 As Integer = 0
+        Dim 进程句柄 As Integer
+        Dim 已记录 As Integer = 0
         Dim 第几个 As Integer
-        当前窗体 = ModMem.FindWindow(头, 空)
+        当前窗体 = ModMem.FindWindow(Nothing, "四国军棋角色版")
         If 当前窗体 Then
             ' A handle already in HwndList has been classified, so the tick stops.
             For 第几个 = 0 To HwndList.Items.Count - 1
-                If 当前窗体 = HwndList.Items(第几个) Then 新增 = 1
+                If 当前窗体 = HwndList.Items(第几个) Then 已记录 = 1
             Next
-            If 新增 = 1 Then
+            If 已记录 = 1 Then
                 Exit Sub
             Else
                 ' The handle is listed before the process is read, so even a failed read is not
@@ -145,10 +141,10 @@ Public Class 进程监控页
                 Call GetWindowThreadProcessId(当前窗体, 当前进程)
                 Try
                     If 当前进程 Then
-                        我 = OpenProcess(&H1F0FFF, 0, 当前进程)
+                        进程句柄 = OpenProcess(&H1F0FFF, 0, 当前进程)
                         Call Delay(500)
                         Dim 当前棋局状态 As String
-                        当前棋局状态 = ReadAddress(我, 4629016) '是否在局中 为1则在局中
+                        当前棋局状态 = ReadAddress(进程句柄, 4629016) '是否在局中 为1则在局中
                         ' In a game the window gets a mark-writing timer; otherwise it only gets a
                         ' timer that removes it from HwndList once it closes.
                         If 当前棋局状态 <> "0" Then
@@ -171,7 +167,7 @@ Public Class 进程监控页
                             End With
                             AddHandler 复盘窗口.Tick, AddressOf 复盘窗口_Tick
                         End If
-                        CloseHandle(我)
+                        CloseHandle(进程句柄)
                     End If
                 Catch
                 End Try
@@ -213,23 +209,23 @@ Public Class 进程监控页
             If StrReverse(码) <> 验 Then Exit Sub
             Call GetWindowThreadProcessId(句柄, 当前进程)
             If 当前进程 = 0 Then Exit Sub
-            Dim 我 As Integer
-            Dim 是否发生换座 As Integer
+            Dim 进程句柄 As Integer
+            Dim 当前方位 As Integer
             Try
-                我 = OpenProcess(&H1F0FFF, 0, 当前进程)
-                是否发生换座 = ReadAddress(我, 4840840) '1~4     0表示未开始游戏
+                进程句柄 = OpenProcess(&H1F0FFF, 0, 当前进程)
+                当前方位 = ReadAddress(进程句柄, 4840840) '1~4     0表示未开始游戏
                 Delay(200)
                 ' A seat of 1–4 means a game has started.
-                If 是否发生换座 > 0 Then
+                If 当前方位 > 0 Then
                     If 状态 = 0 Then
                         ' Writes the same mark value into the red, blue, green and purple tables
                         ' at slots 1–30; icons whose Tag is 0 are skipped.
                         For 第几个 = 1 To 30
                             If 自定义标记图标(第几个).Tag <> 0 Then
-                                WriteAddress(我, 红方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
-                                WriteAddress(我, 蓝方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
-                                WriteAddress(我, 绿方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
-                                WriteAddress(我, 紫方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
+                                WriteAddress(进程句柄, 红方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
+                                WriteAddress(进程句柄, 蓝方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
+                                WriteAddress(进程句柄, 绿方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
+                                WriteAddress(进程句柄, 紫方标记内存(第几个), Val(自定义标记图标(第几个).Tag))
                             End If
                         Next
                         ' Marking the state 1 stops repeated writes for the rest of this game.
@@ -241,7 +237,7 @@ Public Class 进程监控页
                     ' the next game starts.
                     sender.tag = 句柄 & "|0"
                 End If
-                CloseHandle(我)
+                CloseHandle(进程句柄)
             Catch
             End Try
         Else
@@ -311,14 +307,12 @@ Public Class 进程监控页
                 ' Rows 0–2 of the info list give the three other players' accounts; "未知" marks an
                 ' unknown one.
                 Dim 信息(2) As String
-                Dim 头像 As ListViewItem.ListViewSubItem
-                Dim 我方 As Integer
+                Dim 方1 As Integer
                 Dim 方2 As Integer
                 Dim 方3 As Integer
                 信息(0) = 游戏信息页.信息列表View.Items(0).SubItems(1).Text
                 信息(1) = 游戏信息页.信息列表View.Items(1).SubItems(1).Text
                 信息(2) = 游戏信息页.信息列表View.Items(2).SubItems(1).Text
-                头像 = 游戏信息页.信息列表View.Items(0).SubItems(1)
                 复盘管理页.Show()
                 复盘管理页.Top = -复盘管理页.Height * 2
                 复盘管理页.Left = -复盘管理页.Width * 2
@@ -328,32 +322,32 @@ Public Class 进程监控页
                 ' By now the replay has been loaded into the off-screen 复盘管理页, so its per-colour
                 ' layout arrays and name labels are filled; each buffer is replaced by one of
                 ' those arrays below.
-                Dim 头像存储(49) As Byte, 头像存储1(49) As Byte, 头像存储2(49) As Byte
+                Dim 布局1(49) As Byte, 布局2(49) As Byte, 布局3(49) As Byte
                 ' Maps the own colour to the three other seats: row 0 gets (own+2) mod 4, row 1
                 ' (own+1) mod 4, row 2 (own+3) mod 4; own 1 gives 3, 2, 0. Any other value leaves
                 ' all three at 0, red.
                 Select Case 复盘己方颜色
                     Case 0
-                        我方 = 2
+                        方1 = 2
                         方2 = 1
                         方3 = 3
                     Case 1
-                        我方 = 3
+                        方1 = 3
                         方2 = 2
                         方3 = 0
                     Case 2
-                        我方 = 0
+                        方1 = 0
                         方2 = 3
                         方3 = 1
                     Case 3
-                        我方 = 1
+                        方1 = 1
                         方2 = 0
                         方3 = 2
                 End Select
                 ' One flag serves all three blocks and is reset after each write, so one seat's
                 ' save cannot carry into the next.
                 Dim 是否存储 As Boolean = False
-                Dim 名玉 As String = ""
+                Dim 名1 As String = ""
                 Dim 名2 As String = ""
                 Dim 名3 As String = ""
                 ' TIME is written for every known account, even when that seat's save item is off
@@ -363,37 +357,37 @@ Public Class 进程监控页
                     WriteINI("", "TIME", Now.ToString("yyyy-MM-dd HH:mm:ss"), 布局记录文件夹路径 & 信息(0) & "\QQ.ini")
                     ' A layout is saved only when the save menu item for that colour has Tag 1;
                     ' its name label is kept with it.
-                    Select Case 我方
+                    Select Case 方1
                         Case 0
                             If 复盘管理页.保存红方ToolStripMenuItem.Tag = 1 Then
-                                头像存储 = 复盘红棋子布局数组
+                                布局1 = 复盘红棋子布局数组
                                 是否存储 = True
-                                名玉 = 复盘管理页.Label红姓名.Text
+                                名1 = 复盘管理页.Label红姓名.Text
                             End If
                         Case 1
                             If 复盘管理页.保存蓝方ToolStripMenuItem.Tag = 1 Then
-                                头像存储 = 复盘蓝棋子布局数组
+                                布局1 = 复盘蓝棋子布局数组
                                 是否存储 = True
-                                名玉 = 复盘管理页.Label蓝姓名.Text
+                                名1 = 复盘管理页.Label蓝姓名.Text
                             End If
                         Case 2
                             If 复盘管理页.保存绿方ToolStripMenuItem.Tag = 1 Then
-                                头像存储 = 复盘绿棋子布局数组
+                                布局1 = 复盘绿棋子布局数组
                                 是否存储 = True
-                                名玉 = 复盘管理页.Label绿姓名.Text
+                                名1 = 复盘管理页.Label绿姓名.Text
                             End If
                         Case 3
                             If 复盘管理页.保存紫方ToolStripMenuItem.Tag = 1 Then
-                                头像存储 = 复盘紫棋子布局数组
+                                布局1 = 复盘紫棋子布局数组
                                 是否存储 = True
-                                名玉 = 复盘管理页.Label紫姓名.Text
+                                名1 = 复盘管理页.Label紫姓名.Text
                             End If
                     End Select
                     ' The layout goes to a file named by the current second, and NAME is
                     ' overwritten with the latest name.
                     If 是否存储 Then
-                        File.WriteAllBytes(布局记录文件夹路径 & 信息(0) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 头像存储)
-                        WriteINI("", "NAME", 名玉, 布局记录文件夹路径 & 信息(0) & "\QQ.ini")
+                        File.WriteAllBytes(布局记录文件夹路径 & 信息(0) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 布局1)
+                        WriteINI("", "NAME", 名1, 布局记录文件夹路径 & 信息(0) & "\QQ.ini")
                         是否存储 = False
                     End If
                 End If
@@ -404,31 +398,31 @@ Public Class 进程监控页
                     Select Case 方2
                         Case 0
                             If 复盘管理页.保存红方ToolStripMenuItem.Tag = 1 Then
-                                头像存储1 = 复盘红棋子布局数组
+                                布局2 = 复盘红棋子布局数组
                                 是否存储 = True
                                 名2 = 复盘管理页.Label红姓名.Text
                             End If
                         Case 1
                             If 复盘管理页.保存蓝方ToolStripMenuItem.Tag = 1 Then
-                                头像存储1 = 复盘蓝棋子布局数组
+                                布局2 = 复盘蓝棋子布局数组
                                 是否存储 = True
                                 名2 = 复盘管理页.Label蓝姓名.Text
                             End If
                         Case 2
                             If 复盘管理页.保存绿方ToolStripMenuItem.Tag = 1 Then
-                                头像存储1 = 复盘绿棋子布局数组
+                                布局2 = 复盘绿棋子布局数组
                                 是否存储 = True
                                 名2 = 复盘管理页.Label绿姓名.Text
                             End If
                         Case 3
                             If 复盘管理页.保存紫方ToolStripMenuItem.Tag = 1 Then
-                                头像存储1 = 复盘紫棋子布局数组
+                                布局2 = 复盘紫棋子布局数组
                                 是否存储 = True
                                 名2 = 复盘管理页.Label紫姓名.Text
                             End If
                     End Select
                     If 是否存储 Then
-                        File.WriteAllBytes(布局记录文件夹路径 & 信息(1) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 头像存储1)
+                        File.WriteAllBytes(布局记录文件夹路径 & 信息(1) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 布局2)
                         WriteINI("", "NAME", 名2, 布局记录文件夹路径 & 信息(1) & "\QQ.ini")
                         是否存储 = False
                     End If
@@ -440,31 +434,31 @@ Public Class 进程监控页
                     Select Case 方3
                         Case 0
                             If 复盘管理页.保存红方ToolStripMenuItem.Tag = 1 Then
-                                头像存储2 = 复盘红棋子布局数组
+                                布局3 = 复盘红棋子布局数组
                                 是否存储 = True
                                 名3 = 复盘管理页.Label红姓名.Text
                             End If
                         Case 1
                             If 复盘管理页.保存蓝方ToolStripMenuItem.Tag = 1 Then
-                                头像存储2 = 复盘蓝棋子布局数组
+                                布局3 = 复盘蓝棋子布局数组
                                 是否存储 = True
                                 名3 = 复盘管理页.Label蓝姓名.Text
                             End If
                         Case 2
                             If 复盘管理页.保存绿方ToolStripMenuItem.Tag = 1 Then
-                                头像存储2 = 复盘绿棋子布局数组
+                                布局3 = 复盘绿棋子布局数组
                                 是否存储 = True
                                 名3 = 复盘管理页.Label绿姓名.Text
                             End If
                         Case 3
                             If 复盘管理页.保存紫方ToolStripMenuItem.Tag = 1 Then
-                                头像存储2 = 复盘紫棋子布局数组
+                                布局3 = 复盘紫棋子布局数组
                                 是否存储 = True
                                 名3 = 复盘管理页.Label紫姓名.Text
                             End If
                     End Select
                     If 是否存储 Then
-                        File.WriteAllBytes(布局记录文件夹路径 & 信息(2) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 头像存储2)
+                        File.WriteAllBytes(布局记录文件夹路径 & 信息(2) & "\" & Now.ToString("yyyy_MM_dd_HH_mm_ss") & ".jql", 布局3)
                         WriteINI("", "NAME", 名3, 布局记录文件夹路径 & 信息(2) & "\QQ.ini")
                         是否存储 = False
                     End If
