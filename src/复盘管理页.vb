@@ -219,15 +219,15 @@ Partial Public Class 复盘管理页
 
     ''' <summary>
     ''' The sorter is removed before filling. With a sorter active, new items would be inserted in
-    ''' sorted order and Items(日期) would no longer point at the item just added.
+    ''' sorted order and Items(行号) would no longer point at the item just added.
     ''' </summary>
     Private Sub 刷新列表_Click(sender As System.Object, e As System.EventArgs) Handles 刷新列表.Click
         目录ListView.ListViewItemSorter = Nothing
         目录ListView.Clear()
         Dim i As Integer
-        ' 日期 counts the rows actually added, so it is the index of the next new item. Deleted
+        ' 行号 counts the rows actually added, so it is the index of the next new item. Deleted
         ' files are skipped and do not advance it.
-        Dim 日期 As Integer = 0
+        Dim 行号 As Integer = 0
         Dim 文件组() As String = IO.Directory.GetFiles(TextBox快速浏览目录.Text, "*.jgs")
         目录ListView.Columns.Add("文件名", 200)
         目录ListView.Columns.Add("日期", 88)
@@ -251,9 +251,9 @@ Partial Public Class 复盘管理页
             End If
             If 删除标识符 = False Then
                 目录ListView.Items.Add(文件信息.Name, 0)
-                目录ListView.Items(日期).SubItems.Add(日期2)
-                目录ListView.Items(日期).SubItems.Add(文件信息.FullName)
-                日期 += 1
+                目录ListView.Items(行号).SubItems.Add(日期2)
+                目录ListView.Items(行号).SubItems.Add(文件信息.FullName)
+                行号 += 1
             End If
         Next
         ' The sorter is built with column index 1, the date column. Any error it raises is

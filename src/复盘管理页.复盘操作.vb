@@ -149,7 +149,7 @@ Partial Public Class 复盘管理页
     End Sub
 
     Private Sub 导出选中的复盘布局ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 批量导出选中的复盘布局ToolStripMenuItem.Click
-        Dim file_list(19) As Byte, I As Integer, J As Integer
+        Dim 读取字节(19) As Byte, I As Integer, J As Integer
         选择文件夹.Description = "请选择保存的文件夹目录"
         If 选择文件夹.ShowDialog() = DialogResult.OK Then
             Try
@@ -163,33 +163,33 @@ Partial Public Class 复盘管理页
                         复盘紫棋子布局数组(J) = 0
                     Next
                     '正式加载复盘
-                    file_list = File.ReadAllBytes(目录ListView.SelectedItems.Item(I).SubItems(2).Text)
+                    读取字节 = File.ReadAllBytes(目录ListView.SelectedItems.Item(I).SubItems(2).Text)
                     '------------------------开局布局-----------------------------
-                    If file_list(32) = 0 Then
+                    If 读取字节(32) = 0 Then
                         ' Red's 30 layout bytes sit 28 bytes after its marker. J = 60 lands in
                         ' slot 20 and J = 89 in slot 49. Blue, green and purple follow the same
                         ' pattern in blocks 88 bytes apart, with markers at 120, 208 and 296 that
                         ' must equal 1, 2 and 3.
                         For J = 60 To 89
-                            复盘红棋子布局数组(J - 40) = file_list(J)
+                            复盘红棋子布局数组(J - 40) = 读取字节(J)
                         Next
                     End If
 
-                    If file_list(120) = 1 Then
+                    If 读取字节(120) = 1 Then
                         For J = 148 To 177
-                            复盘蓝棋子布局数组(J - 128) = file_list(J)
+                            复盘蓝棋子布局数组(J - 128) = 读取字节(J)
                         Next
                     End If
 
-                    If file_list(208) = 2 Then
+                    If 读取字节(208) = 2 Then
                         For J = 236 To 265
-                            复盘绿棋子布局数组(J - 216) = file_list(J)
+                            复盘绿棋子布局数组(J - 216) = 读取字节(J)
                         Next
                     End If
 
-                    If file_list(296) = 3 Then
+                    If 读取字节(296) = 3 Then
                         For J = 324 To 353
-                            复盘紫棋子布局数组(J - 304) = file_list(J)
+                            复盘紫棋子布局数组(J - 304) = 读取字节(J)
                         Next
                     End If
                     Dim fi As New FileInfo(目录ListView.SelectedItems.Item(I).SubItems(2).Text)

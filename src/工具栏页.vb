@@ -15,10 +15,9 @@ Public Class 工具栏页
     Private Sub 工具栏页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim GLEFT = GetINI("启动坐标", "GLEFT", "", INI文件路径)
         If GLEFT <> "" Then
-            Dim GLEFT值 As Integer = CInt(GLEFT)
             ' Both keys must hold integers, as FormClosing writes them, or CInt throws.
             Dim GTOP = CInt(GetINI("启动坐标", "GTOP", "", INI文件路径))
-            Me.Left = GLEFT值
+            Me.Left = CInt(GLEFT)
             Me.Top = GTOP
             ' FormClosing saves negatives as 0, so a negative value here comes only from editing
             ' the INI by hand.

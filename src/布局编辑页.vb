@@ -110,26 +110,26 @@ Public Class 布局编辑页
             If 选中闪烁.Tag <> sender.TAG Then
                 ' Both codes are read as strings, so they are compared below with "2", "3" and
                 ' "4".
-                Dim A颜色 As String = 棋子布局数组(选中闪烁.Tag)
-                Dim b颜色 As String = 棋子布局数组(sender.TAG)
+                Dim A棋子 As String = 棋子布局数组(选中闪烁.Tag)
+                Dim B棋子 As String = 棋子布局数组(sender.TAG)
                 ' Rules are checked for both pieces, using the code table in TextBox1. 军棋 (2) may
                 ' stand only on 46 or 48, 地雷 (3) only above 39, which is the last two rows, and 炸弹
                 ' (4) only above 24, which means not in the first row. A failing rule returns
                 ' while the timer still runs, so the first selection keeps blinking and another
                 ' target can be tried.
-                If A颜色 = "2" Then
+                If A棋子 = "2" Then
                     If sender.TAG = "46" OrElse sender.TAG = "48" Then
                     Else
                         Exit Sub
                     End If
                 End If
-                If b颜色 = "2" Then
+                If B棋子 = "2" Then
                     If 选中闪烁.Tag = "46" OrElse 选中闪烁.Tag = "48" Then
                     Else
                         Exit Sub
                     End If
                 End If
-                If A颜色 = "3" Then
+                If A棋子 = "3" Then
                     ' Tags are strings, but against an Integer they are compared as numbers; for
                     ' example, "45" > 39 is true.
                     If sender.TAG > 39 Then
@@ -137,26 +137,26 @@ Public Class 布局编辑页
                         Exit Sub
                     End If
                 End If
-                If b颜色 = "3" Then
+                If B棋子 = "3" Then
                     If 选中闪烁.Tag > 39 Then
                     Else
                         Exit Sub
                     End If
                 End If
-                If A颜色 = "4" Then
+                If A棋子 = "4" Then
                     If sender.TAG > 24 Then
                     Else
                         Exit Sub
                     End If
                 End If
-                If b颜色 = "4" Then
+                If B棋子 = "4" Then
                     If 选中闪烁.Tag > 24 Then
                     Else
                         Exit Sub
                     End If
                 End If
-                A数组变量模块.棋子布局数组(sender.TAG) = A颜色
-                A数组变量模块.棋子布局数组(选中闪烁.Tag) = b颜色
+                A数组变量模块.棋子布局数组(sender.TAG) = A棋子
+                A数组变量模块.棋子布局数组(选中闪烁.Tag) = B棋子
                 ' Redraws both squares. InitialImage keeps a copy of the new image so the blink
                 ' timer and a deselection can restore it.
                 For C = 1 To 12
@@ -331,59 +331,59 @@ Public Class 布局编辑页
     ''' squares 20–49 into the shared array.
     ''' </summary>
     Private Sub 随机布局_Click(sender As Object, e As EventArgs) Handles 随机布局.Click
-        Dim SJbeichu(0 To 49) As Byte
+        Dim 随机棋盘(0 To 49) As Byte
         Dim 随机数 As New Random()
 
         ' A nonzero mark on the five empty squares keeps every random draw off them; they are set
         ' back to 0 before the copy.
-        SJbeichu(26) = 20
-        SJbeichu(28) = 20
-        SJbeichu(32) = 20
-        SJbeichu(36) = 20
-        SJbeichu(38) = 20
+        随机棋盘(26) = 20
+        随机棋盘(28) = 20
+        随机棋盘(32) = 20
+        随机棋盘(36) = 20
+        随机棋盘(38) = 20
 
         ' Next(1, 3) returns 1 or 2, so the 军棋 goes to 46 or 48 with equal odds.
         Dim 位置 As Integer = 随机数.Next(1, 3)
-        If 位置 = 1 Then SJbeichu(46) = 2 Else SJbeichu(48) = 2
+        If 位置 = 1 Then 随机棋盘(46) = 2 Else 随机棋盘(48) = 2
 
         ' Places three 地雷 in 40–49, since Next's upper bound is exclusive. Decrementing C when a
         ' square is taken repeats that iteration, so the loop ends only after three free squares
         ' are filled.
         For C = 0 To 2
             位置 = 随机数.Next(40, 50)
-            If SJbeichu(位置) = 0 Then SJbeichu(位置) = 3 Else C = C - 1 '后排
+            If 随机棋盘(位置) = 0 Then 随机棋盘(位置) = 3 Else C = C - 1 '后排
         Next
         ' Places two 炸弹 anywhere in 25–49, using the same retry.
         For C = 0 To 1
             位置 = 随机数.Next(25, 50)
-            If SJbeichu(位置) = 0 Then SJbeichu(位置) = 4 Else C = C - 1
+            If 随机棋盘(位置) = 0 Then 随机棋盘(位置) = 4 Else C = C - 1
         Next
 
         ' The other 19 codes come from List1. In total, 1+3+2+19 = 25 pieces, which equals 30
         ' squares minus 5 empty ones, so every retry loop ends and every non-empty square gets
         ' filled.
-        Dim SJzhuanjiang(0 To 18) As Byte
+        Dim 其余棋子(0 To 18) As Byte
         For C = 0 To 18
-            SJzhuanjiang(C) = List1.Items(C)
+            其余棋子(C) = List1.Items(C)
         Next
         ' These pieces may land anywhere in 20–49, the first row included.
         For C = 0 To 18
             位置 = 随机数.Next(20, 50)
-            If SJbeichu(位置) = 0 Then SJbeichu(位置) = SJzhuanjiang(C) Else C = C - 1
+            If 随机棋盘(位置) = 0 Then 随机棋盘(位置) = 其余棋子(C) Else C = C - 1
         Next
-        SJbeichu(26) = 0
-        SJbeichu(28) = 0
-        SJbeichu(32) = 0
-        SJbeichu(36) = 0
-        SJbeichu(38) = 0
+        随机棋盘(26) = 0
+        随机棋盘(28) = 0
+        随机棋盘(32) = 0
+        随机棋盘(36) = 0
+        随机棋盘(38) = 0
 
         For C = 20 To 49
-            A数组变量模块.棋子布局数组(C) = SJbeichu(C)
+            A数组变量模块.棋子布局数组(C) = 随机棋盘(C)
         Next
         For C = 20 To 49
             For a = 0 To 12
-                ' Redraws each square; the self-assignment leaves the byte unchanged.
-                If 棋子布局数组(C) = 棋颜色(a).Tag Then 布局棋子(C).Image = 棋颜色(a).Image : 布局棋子(C).InitialImage = 布局棋子(C).Image : 棋子布局数组(C) = 棋子布局数组(C) : Exit For
+                ' Redraws each square.
+                If 棋子布局数组(C) = 棋颜色(a).Tag Then 布局棋子(C).Image = 棋颜色(a).Image : 布局棋子(C).InitialImage = 布局棋子(C).Image : Exit For
             Next
         Next
 
@@ -423,11 +423,11 @@ Public Class 布局编辑页
             If File.Exists(SL) Then 获取声音及配置.Tag = SL
         Else
             Try
-                Dim 获取游戏目录 = Registry.CurrentUser
-                Dim 游戏目录 = 获取游戏目录.OpenSubKey("Software\Tencent\QQGame\SYS", True)
-                If 游戏目录 IsNot Nothing Then
-                    Dim 获取游戏目录2 = 游戏目录.GetValue("tempestrootdirectory")
-                    SL = 获取游戏目录2 & "\MiniGames\junqiRPG\res\Select.wav"
+                Dim 当前用户 = Registry.CurrentUser
+                Dim 游戏注册表项 = 当前用户.OpenSubKey("Software\Tencent\QQGame\SYS", True)
+                If 游戏注册表项 IsNot Nothing Then
+                    Dim 游戏目录 = 游戏注册表项.GetValue("tempestrootdirectory")
+                    SL = 游戏目录 & "\MiniGames\junqiRPG\res\Select.wav"
                     WriteINI("布局编辑", "SelectWAV", SL, INI文件路径)
                     获取声音及配置.Tag = SL
                 End If

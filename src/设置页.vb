@@ -57,15 +57,15 @@ Partial Public Class 设置页
         If IO.File.Exists(IFcustom) Then
             For i = 1 To 30
                 Dim x As Integer = Val(GetINI("", i.ToString, "", IFcustom))
-                If x = 0 Or x = 0 Then
+                If x = 0 Then
                     自定义标记图标(i).Image = Nothing : 自定义标记图标(i).Tag = 0
                 Else
                     自定义标记图标(i).Image = 标记页图标(x).Image : 自定义标记图标(i).Tag = x
                 End If
             Next
         Else
-            Dim aaa As New IO.FileStream(IFcustom, IO.FileMode.Create)
-            aaa.Close()
+            Dim objWriter As New IO.FileStream(IFcustom, IO.FileMode.Create)
+            objWriter.Close()
             Custom恢复默认.PerformClick()
         End If
     End Sub

@@ -458,10 +458,10 @@ Partial Public Class 设置页
             ' WScript.Shell is created late-bound through COM, so its members are resolved only at
             ' run time and any failure lands in the message-box catch.
             Dim shellApp As Object = CreateObject("WScript.Shell")
-            Dim disktop As String = shellApp.SpecialFolders("Desktop")
+            Dim desktop As String = shellApp.SpecialFolders("Desktop")
             ' The desktop shortcut is named 布局编辑器.lnk. It starts this same executable in its
             ' startup folder with 布局编辑器 as the command-line argument.
-            With shellApp.CreateShortcut(disktop & "\" & "布局编辑器" & ".lnk")
+            With shellApp.CreateShortcut(desktop & "\" & "布局编辑器" & ".lnk")
 
                 .Arguments = "布局编辑器" '启动参数
                 .Description = "布局编辑器" '描述
