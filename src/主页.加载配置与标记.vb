@@ -294,12 +294,12 @@ Partial Public Class 主页
 
     Private Sub 标记_Click(sender As Object, e As EventArgs) Handles 标记.Click, T标记.Click
         焦点.Focus()
-        Dim v, s As String, ap, a2, vv, m, m2 As Integer
+        Dim v, s As String, 游戏窗口, 清除按钮, 鼠标位置, 对话框, 当前对话框 As Integer
         v = 会员购买激活页.激活码.Text
         s = 设置页.ACT.Tag
         If StrReverse(v) = s Then
-            ap = FindWindow(Nothing, "四国军棋角色版")
-            If ap = 0 Then
+            游戏窗口 = FindWindow(Nothing, "四国军棋角色版")
+            If 游戏窗口 = 0 Then
                 弹出提示("", 3000)
             Else
                 For i = 1 To 30
@@ -307,31 +307,31 @@ Partial Public Class 主页
                         For q = 1 To 3
                             Select Case q
                                 Case 1
-                                    vv = 左家标记鼠标(i).Y * 65536 + 左家标记鼠标(i).X
+                                    鼠标位置 = 左家标记鼠标(i).Y * 65536 + 左家标记鼠标(i).X
                                 Case 2
-                                    vv = 对家标记鼠标(i).Y * 65536 + 对家标记鼠标(i).X
+                                    鼠标位置 = 对家标记鼠标(i).Y * 65536 + 对家标记鼠标(i).X
                                 Case 3
-                                    vv = 右家标记鼠标(i).Y * 65536 + 右家标记鼠标(i).X
+                                    鼠标位置 = 右家标记鼠标(i).Y * 65536 + 右家标记鼠标(i).X
                             End Select
-                            PostMessage(ap, &H204, 0&, vv)
-                            PostMessage(ap, &H205, 0&, vv)
+                            PostMessage(游戏窗口, &H204, 0&, 鼠标位置)
+                            PostMessage(游戏窗口, &H205, 0&, 鼠标位置)
                             Delay(15)
-                            m = FindWindowEx(0, 0, "#32770", "")
-                            If m <> 0 Then
-                                m2 = m
-                                Do Until m2 = 0
-                                    a2 = FindWindowEx(m2, 0, "Button", "清除标记")
-                                    If a2 Then
-                                        If IsWindowVisible(a2) > 0 Then
+                            对话框 = FindWindowEx(0, 0, "#32770", "")
+                            If 对话框 <> 0 Then
+                                当前对话框 = 对话框
+                                Do Until 当前对话框 = 0
+                                    清除按钮 = FindWindowEx(当前对话框, 0, "Button", "清除标记")
+                                    If 清除按钮 Then
+                                        If IsWindowVisible(清除按钮) > 0 Then
                                             Dim 标记 As Integer = 自定义标记图标(i).Tag
-                                            Dim a7 As Integer = GetDlgItem(m2, 标记面板ID(标记))
+                                            Dim 标记按钮 As Integer = GetDlgItem(当前对话框, 标记面板ID(标记))
                                             Dim 坐标 As Integer = 131074
-                                            PostMessage(a7, &H201, 0&, 坐标)
-                                            PostMessage(a7, &H202, 0&, 坐标)
+                                            PostMessage(标记按钮, &H201, 0&, 坐标)
+                                            PostMessage(标记按钮, &H202, 0&, 坐标)
                                             Exit Do
                                         End If
                                     End If
-                                    m2 = FindWindowEx(0, m2, "#32770", "")
+                                    当前对话框 = FindWindowEx(0, 当前对话框, "#32770", "")
                                 Loop
                             End If
 

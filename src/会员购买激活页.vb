@@ -10,7 +10,7 @@ Public Class 会员购买激活页
         设置页.Show()
     End Sub
 
-    Private Sub VIP购买激活页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 会员购买激活页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Parked off-screen before shrinking, so the full designer-size form is never seen; the
         ' window is then cut to BGM's 385×297.
         Me.Top = -Me.Height

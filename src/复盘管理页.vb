@@ -5,12 +5,12 @@ Partial Public Class 复盘管理页
     ''' Maximizing is undone at once, so the window stays at the size taken from its background
     ''' image.
     ''' </summary>
-    Private Sub 页_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub 复盘管理页_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Maximized Then
             Me.WindowState = FormWindowState.Normal
         End If
     End Sub
-    Private Sub 复盘布局查看页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 复盘管理页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The shared piece arrays are built only once; they must exist before 初始化棋子 below indexes
         ' cells 20 to 49.
         If 布局复盘是否定义 = 0 Then

@@ -148,7 +148,7 @@ Partial Public Class 复盘管理页
         刷新列表.PerformClick()
     End Sub
 
-    Private Sub 导出选中的复盘布局ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 批量导出选中的复盘布局ToolStripMenuItem.Click
+    Private Sub 批量导出选中的复盘布局ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 批量导出选中的复盘布局ToolStripMenuItem.Click
         Dim 读取字节(19) As Byte, I As Integer, J As Integer
         选择文件夹.Description = "请选择保存的文件夹目录"
         If 选择文件夹.ShowDialog() = DialogResult.OK Then
@@ -219,7 +219,7 @@ Partial Public Class 复盘管理页
         If 主页.Tag = "JQL" Then 布局编辑页.BGM.BackgroundImage = 设置页.PF2.BackgroundImage
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 编辑红ToolStripMenuItem.Click, 编辑绿ToolStripMenuItem.Click _
+    Private Sub 编辑红ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 编辑红ToolStripMenuItem.Click, 编辑绿ToolStripMenuItem.Click _
 , 编辑蓝ToolStripMenuItem.Click, 编辑紫ToolStripMenuItem.Click
         ' Tags 0 to 3 map to red, blue, green and purple, the same mapping used for saving. The
         ' chosen replay array goes into 棋子布局数组 before the editor is opened.

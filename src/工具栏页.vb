@@ -53,7 +53,7 @@ Public Class 工具栏页
     Private Sub G重记_click(sender As Object, e As EventArgs) Handles G重记.Click, T重记.Click
         My.Forms.主页.重记.PerformClick()
     End Sub
-    Private Sub G设置_click(sender As Object, e As EventArgs) Handles G更多.Click, T更多.Click
+    Private Sub G更多_Click(sender As Object, e As EventArgs) Handles G更多.Click, T更多.Click
         My.Forms.菜单页.Show()
         My.Forms.菜单页.BringToFront()
         My.Forms.菜单页.Left = MousePosition.X

@@ -6,7 +6,7 @@ Public Class 菜单页
     ''' area takes that size, which leaves the extra buttons placed further right outside it, then
     ''' sits just above and left of the screen origin.
     ''' </summary>
-    Private Sub 托盘菜单页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub 菜单页_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BGM.Width = 打开设置.Width * 2 + 2
         BGM.Height = 标题.Height + 会员BGM.Height + 布局编辑.Height * 2 + 退出.Height + 2
         Me.ClientSize = BGM.Size
@@ -18,7 +18,7 @@ Public Class 菜单页
     ''' Hiding instead of closing keeps this instance alive, so the menu disappears whenever focus
     ''' moves elsewhere.
     ''' </summary>
-    Private Sub 托盘菜单页_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
+    Private Sub 菜单页_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
         Me.Hide()
     End Sub
 

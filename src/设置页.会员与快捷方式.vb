@@ -124,7 +124,7 @@ Partial Public Class 设置页
     ''' <summary>
     ''' Whenever any of the listed buttons receives focus, focus moves straight to the 焦点 button.
     ''' </summary>
-    Private Sub 标记速度选择_GotFocus(sender As Object, e As EventArgs) Handles 开通会员.GotFocus, Button热键.GotFocus, Button关于.GotFocus, Button游戏配置.GotFocus, Button常规.GotFocus, Button布局复盘.GotFocus, Button会员功能.GotFocus, Button个性装扮.GotFocus, Button1.GotFocus, 关闭.GotFocus
+    Private Sub 开通会员_GotFocus(sender As Object, e As EventArgs) Handles 开通会员.GotFocus, Button热键.GotFocus, Button关于.GotFocus, Button游戏配置.GotFocus, Button常规.GotFocus, Button布局复盘.GotFocus, Button会员功能.GotFocus, Button个性装扮.GotFocus, Button1.GotFocus, 关闭.GotFocus
         焦点.Focus()
     End Sub
     ''' <summary>

@@ -57,7 +57,7 @@ Partial Public Class 设置页
 
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles 关闭.Click
+    Private Sub 关闭_Click(sender As Object, e As EventArgs) Handles 关闭.Click
         Me.Hide()
     End Sub
 
@@ -95,7 +95,7 @@ Partial Public Class 设置页
 
     End Sub
 
-    Private Sub BGM_MouseDown(sender As Object, e As MouseEventArgs) Handles 标题栏.MouseDown, 标题Tile.MouseDown
+    Private Sub 标题栏_MouseDown(sender As Object, e As MouseEventArgs) Handles 标题栏.MouseDown, 标题Tile.MouseDown
         ' Releases the mouse capture held by the pressed control, then sends a system-command
         ' message to this form's own window handle, so a press on the title areas is handed to
         ' Windows instead of being handled by the control.
@@ -360,7 +360,7 @@ Partial Public Class 设置页
         End If
     End Sub
 
-    Private Sub Button5_Click_1(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         If sender.TAG = 0 Then
             sender.TEXT = "收起编辑框"
             ' Tag 0 means collapsed. Expanding sets Panel4's height to the editor's bottom plus a

@@ -77,7 +77,7 @@ Public Class 复盘Tests
                Assert.Equal({"一局.jgs", "二局.jgs"}, 选择路径(二局, Sub() 调用(复, "调入复盘_Click", 复.调入复盘, EventArgs.Empty)).OrderBy(Function(f) f, StringComparer.Ordinal).ToArray())
                Assert.Equal("当前复盘：二局.jgs", 复.Label当前复盘.Text)
                Assert.Same(蓝色图(12).Image, 复盘蓝布局棋子(48).Image)
-               调用(复, "ToolStripMenuItem1_Click", 复.编辑蓝ToolStripMenuItem, EventArgs.Empty)
+               调用(复, "编辑红ToolStripMenuItem_Click", 复.编辑蓝ToolStripMenuItem, EventArgs.Empty)
                Assert.True(MyProject.Forms.布局编辑页.Visible)
                Assert.Equal(2, 棋子布局数组(48))
                Assert.Same(蓝色图(12).Image, 布局棋子(48).Image)
@@ -99,7 +99,7 @@ Public Class 复盘Tests
                Next
                Dim 导出 = 新文件夹()
                复.选择文件夹.SelectedPath = 导出
-               Dim 文字 = 关闭对话框(Sub() 选择路径("", Sub() 调用(复, "导出选中的复盘布局ToolStripMenuItem_Click", Nothing, EventArgs.Empty)))
+               Dim 文字 = 关闭对话框(Sub() 选择路径("", Sub() 调用(复, "批量导出选中的复盘布局ToolStripMenuItem_Click", Nothing, EventArgs.Empty)))
                Assert.Contains("导出完成！", String.Join("", 文字))
                Assert.Equal({"乙局_红.jql", "乙局_蓝.jql", "甲局_红.jql", "甲局_蓝.jql"}, IO.Directory.GetFiles(导出).Select(Function(f) IO.Path.GetFileName(f)).OrderBy(Function(f) f).ToArray())
                Assert.Equal(2, IO.File.ReadAllBytes(IO.Path.Combine(导出, "甲局_蓝.jql"))(48))
