@@ -22,16 +22,16 @@ Partial Public Class 主页
     ''' </summary>
     Private Sub 注册热键_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 注册热键.Click
         If 设置页.热键重记.Checked = True Then
-            RegisterHotKey(Me.Handle, 0, 2, 82)
+            RegisterHotKey(Me.Handle, 0, 2, Keys.R)
         Else
             UnRegisterHotKey(Me.Handle, 0)
         End If
 
         If 设置页.热键换色.Checked = True Then
-            RegisterHotKey(Me.Handle, 4, 2, 49)
-            RegisterHotKey(Me.Handle, 5, 2, 50)
-            RegisterHotKey(Me.Handle, 6, 2, 51)
-            RegisterHotKey(Me.Handle, 7, 2, 52)
+            RegisterHotKey(Me.Handle, 4, 2, Keys.D1)
+            RegisterHotKey(Me.Handle, 5, 2, Keys.D2)
+            RegisterHotKey(Me.Handle, 6, 2, Keys.D3)
+            RegisterHotKey(Me.Handle, 7, 2, Keys.D4)
         Else
             UnRegisterHotKey(Me.Handle, 4)
             UnRegisterHotKey(Me.Handle, 5)
@@ -40,20 +40,20 @@ Partial Public Class 主页
         End If
 
         If 设置页.热键标记全部.Checked = True Then
-            RegisterHotKey(Me.Handle, 1, 0, 112)
+            RegisterHotKey(Me.Handle, 1, 0, Keys.F1)
         Else
             UnRegisterHotKey(Me.Handle, 1)
         End If
 
         If 设置页.热键标记上下家.Checked = True Then
-            RegisterHotKey(Me.Handle, 2, 0, 113)
+            RegisterHotKey(Me.Handle, 2, 0, Keys.F2)
         Else
             UnRegisterHotKey(Me.Handle, 2)
         End If
 
 
         If 设置页.热键标记对家.Checked = True Then
-            RegisterHotKey(Me.Handle, 3, 0, 114)
+            RegisterHotKey(Me.Handle, 3, 0, Keys.F3)
             UnRegisterHotKey(Me.Handle, 3)
         Else
         End If
